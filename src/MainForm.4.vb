@@ -277,7 +277,7 @@ Partial Public Class MainForm
         lblHDMOD1_LeftLabel.Text = "Please make sure that the com Port you have selected is the one the device is connected to and then press Connect!"
     End Sub
 
-    Public Sub MSG(strMessage As String, strCurrentTask As String, BColor As Color, booEN As Boolean)
+    Public Sub MSG(strMessage As String, Optional strCurrentTask As String = "", Optional BColor As Color = Nothing, Optional booEN As Boolean = False)
         lblMainMSG.Text = strMessage
         lblMainMSG.BackColor = BColor
         lblMainMSG.Visible = True
@@ -303,15 +303,15 @@ Partial Public Class MainForm
         End If
 
         ' Now request Serial Number. If this step succeeds, then the device will become authorised for basic and / or advanced mode, depending on the serial number.
-        If Not GetSerialNumber() Then
+        If Not HDMOD.GetSerialNumber() Then
             MsgBox("No valid device has been detected on this serial port.")
             Exit Sub
         End If
 
-        If Not GetHWVersion() Then
+        If Not HDMOD.GetHWVersion() Then
             ' If the HW version cannot be read, "1010" is assumed. The old-firmware branch below
             ' compares against this same value to choose its fallback info string.
-            SYSSettings.HWVer = "1010"
+            HDMOD.SYSSettings.HWVer = "1010"
         End If
 
         ' A HW version whose first character is not a digit marks the unit as a tester. Testers
@@ -323,9 +323,9 @@ Partial Public Class MainForm
         ' overwrite the vendor and section fields with values read from the encoder and the HW
         ' version. Then recompose the string, so that the decompose below works on the patched
         ' string.
-        If Not GetDeviceInfo() Then
-            MsgBox("The connected device, with HW version = " & SYSSettings.HWVer & ", is not fully supported by this application.")
-            DeviceInfo.booDeviceWithOldFWVersion = True
+        If Not HDMOD.GetDeviceInfo() Then
+            MsgBox("The connected device, with HW version = " & HDMOD.SYSSettings.HWVer & ", is not fully supported by this application.")
+            HDMOD.DeviceInfo.booDeviceWithOldFWVersion = True
             If HDMOD.SYSSettings.HWVer = "1010" Then
                 txtDeviceInfoString.Text = "0000000003330300000000004E45555452414C000000000000000000556E6B6E6F776E000000000000000000050100000000000000000000000000004465766963652077697468206F6C642046572056657273696F6E000000000000"
 
@@ -334,14 +334,14 @@ Partial Public Class MainForm
 
             End If
             cmdDeComposeDeviceInfoString_Click(sender, e)
-            If Not GetEncDetails() Then
+            If Not HDMOD.GetEncDetails() Then
                 booGlobalError = True
                 cmdMainDisconnect_Click(sender, e)
                 MSG(strFailed, "", Color.Coral, False)
                 Exit Sub
             End If
-            txtDevInfVendorID.Text = SYSSettings.VendorID_fromENC
-            txtDevInfVendor.Text = VendorNameFromVendorID(SYSSettings.VendorID_fromENC)
+            txtDevInfVendorID.Text = HDMOD.SYSSettings.VendorID_fromENC
+            txtDevInfVendor.Text = VendorNameFromVendorID(HDMOD.SYSSettings.VendorID_fromENC)
             ' The section count is the second HW version character plus one. For example, "1010"
             ' gives 0 + 1 = 1 section and "1230" gives 2 + 1 = 3. That character must be a digit
             ' for CInt to convert it.
@@ -349,7 +349,7 @@ Partial Public Class MainForm
             cmdComposeDeviceInfoString_Click(sender, e)
 
         Else
-            txtDeviceInfoString.Text = DeviceInfo.strDeviceInfoString
+            txtDeviceInfoString.Text = HDMOD.DeviceInfo.strDeviceInfoString
         End If
 
         booGlobalError = False
@@ -359,37 +359,37 @@ Partial Public Class MainForm
 
         ' On old firmware the HW version boxes are overwritten with the version read from the
         ' device, not the value from the decomposed string.
-        If DeviceInfo.booDeviceWithOldFWVersion = True Then
-            txtHDMOD1HWVer.Text = SYSSettings.HWVer
-            txtHDMOD1HWVer_User.Text = SYSSettings.HWVer
+        If HDMOD.DeviceInfo.booDeviceWithOldFWVersion = True Then
+            txtHDMOD1HWVer.Text = HDMOD.SYSSettings.HWVer
+            txtHDMOD1HWVer_User.Text = HDMOD.SYSSettings.HWVer
         End If
 
-        If Not GetSWVersion() Then
+        If Not HDMOD.GetSWVersion() Then
             booGlobalError = True
             cmdMainDisconnect_Click(sender, e)
             MSG(strFailed, "", Color.Coral, False)
             Exit Sub
         Else
-            txtHDMOD1SWVer.Text = SYSSettings.SWVer
+            txtHDMOD1SWVer.Text = HDMOD.SYSSettings.SWVer
         End If
 
         ' Non-testers re-read the serial number here to fill the display boxes. A failure at this
         ' point tears the connection down.
         If Not (booDeviceIsTester) Then
-            If Not GetSerialNumber() Then
+            If Not HDMOD.GetSerialNumber() Then
                 booGlobalError = True
                 cmdMainDisconnect_Click(sender, e)
                 MSG(strFailed, "", Color.Coral, False)
                 Exit Sub
             Else
-                txtHDMOD1SerialNo.Text = SYSSettings.SerialNumber
-                txtHDMOD1SerialNo_User.Text = SYSSettings.SerialNumber
-                txtHDMOD1SWVer_User.Text = SYSSettings.SWVer
+                txtHDMOD1SerialNo.Text = HDMOD.SYSSettings.SerialNumber
+                txtHDMOD1SerialNo_User.Text = HDMOD.SYSSettings.SerialNumber
+                txtHDMOD1SWVer_User.Text = HDMOD.SYSSettings.SWVer
 
             End If
         Else
-            SYSSettings.SerialNumber = "1111111111"
-            txtHDMOD1SerialNo.Text = SYSSettings.SerialNumber
+            HDMOD.SYSSettings.SerialNumber = "1111111111"
+            txtHDMOD1SerialNo.Text = HDMOD.SYSSettings.SerialNumber
             TabCtrl.SelectedIndex = 1
         End If
 
@@ -473,7 +473,7 @@ Partial Public Class MainForm
                     strComPortName = cmbMainComPort.Text
                     If booOpen Then booCommAdapterClassIsOpen = OpenCommAdapterClass(True)
 
-                    If booConfigure And booCommAdapterClassIsOpen Then booCommAdapterIsConfigured = SetAdapter()
+                    If booConfigure And booCommAdapterClassIsOpen Then booCommAdapterIsConfigured = HDMOD.SetAdapter()
 
                 Case Else
                     AppErrMSG("Unknown Tab")
@@ -655,11 +655,11 @@ L3:
         Dim intSelectedModulator As Integer
         Dim intPointedModulator As Integer
 
-        If DeviceInfo.intSections > 1 Then
+        If HDMOD.DeviceInfo.intSections > 1 Then
             intSelectedModulator = cmbSelectSection_User.SelectedIndex + 1
-            If Not GetPointedModulator(intPointedModulator) Then GoTo L0
+            If Not HDMOD.GetPointedModulator(intPointedModulator) Then GoTo L0
             If intSelectedModulator <> intPointedModulator Then
-                If Not PointMOD(intSelectedModulator) Then GoTo L0
+                If Not HDMOD.PointMOD(intSelectedModulator) Then GoTo L0
             End If
 
         End If

@@ -466,6 +466,7 @@ GetTSError:
         HDMOD.TSSettings2Apply.NETName = txtNETName.Text
         HDMOD.TSSettings2Apply.ProviderName = txtProviderName.Text
 
+        HDMOD.strMessages = ""
         If Not HDMOD.ApplyTSSettings Then GoTo ApplyTSError
         ' The readback refreshes the form with what the device actually stored and sets
         ' booGlobalError.
@@ -478,7 +479,7 @@ GetTSError:
 ApplyTSError:
 
         MSG(strFailed, "", Color.Coral, False)
-        HDMOD.strMessages = "The execution of your last Operation Failed" & vbCrLf & "Please make sure that a device Is switched ON."
+        If HDMOD.strMessages = "" Then HDMOD.strMessages = "The execution of your last Operation Failed" & vbCrLf & "Please make sure that a device Is switched ON."
         txtNoteBoard.Text = HDMOD.strMessages
 
     End Sub

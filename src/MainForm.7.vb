@@ -137,7 +137,7 @@ next_switch:
         Me.Refresh()
 
         ' The register group comes from the combo here, while the mode buttons always use "OFDM".
-        If Not WriteModRegister(cmbHDMOD1MODRegGroup.Text, strModReg, strRegValue) Then
+        If Not HDMOD.WriteModRegister(cmbHDMOD1MODRegGroup.Text, strModReg, strRegValue) Then
             GoTo Read_ErrTag
         End If
 
@@ -168,13 +168,13 @@ Read_ErrTag:
         End Select
 
         strModReg = "F751"
-        If Not WriteModRegister("OFDM", strModReg, strRegValue) Then
+        If Not HDMOD.WriteModRegister("OFDM", strModReg, strRegValue) Then
             GoTo ErrTag
         End If
 
         'I only need to restore calibration when going into COFDM mode.
         If cmdMode_Button.Name = "cmdHDMOD1_COFDMMode" Then
-            If Not SetCalibrationData() Then
+            If Not HDMOD.SetCalibrationData() Then
                 GoTo ErrTag
             End If
         End If
@@ -241,19 +241,19 @@ ErrTag:
 
             ' Builds a bitmask: ENC1 = 1, ENC2 = 2, ENC3 = 4, ENC4 = 8. Ticking ENC1 and ENC3
             ' gives 5. A ticked box beyond DeviceInfo.intSections is ignored.
-            If cbxTableToENC1.CheckState = CheckState.Checked And DeviceInfo.intSections >= 1 Then
+            If cbxTableToENC1.CheckState = CheckState.Checked And HDMOD.DeviceInfo.intSections >= 1 Then
                 strSendingTable &= "ENC1" & ControlChars.NewLine
                 intDestENC += 2 ^ 0
             End If
-            If cbxTableToENC2.CheckState = CheckState.Checked And DeviceInfo.intSections >= 2 Then
+            If cbxTableToENC2.CheckState = CheckState.Checked And HDMOD.DeviceInfo.intSections >= 2 Then
                 strSendingTable &= "ENC2" & ControlChars.NewLine
                 intDestENC += 2 ^ 1
             End If
-            If cbxTableToENC3.CheckState = CheckState.Checked And DeviceInfo.intSections >= 3 Then
+            If cbxTableToENC3.CheckState = CheckState.Checked And HDMOD.DeviceInfo.intSections >= 3 Then
                 strSendingTable &= "ENC3" & ControlChars.NewLine
                 intDestENC += 2 ^ 2
             End If
-            If cbxTableToENC4.CheckState = CheckState.Checked And DeviceInfo.intSections >= 4 Then
+            If cbxTableToENC4.CheckState = CheckState.Checked And HDMOD.DeviceInfo.intSections >= 4 Then
                 strSendingTable &= "ENC4" & ControlChars.NewLine
                 intDestENC += 2 ^ 3
             End If
@@ -335,7 +335,7 @@ ErrTag:
         ' The mask fits one hex digit, with a maximum of F for all four encoders.
         Dim strTableDest As String = FormatRegister(Hex(intDestENC), "Hex", 1)
 
-        If Not UpLoadTable(strTableDest, strTableString) Then
+        If Not HDMOD.UpLoadTable(strTableDest, strTableString) Then
             GoTo ErrTag
         End If
 
@@ -374,32 +374,32 @@ ErrTag:
 
         MSG(strWait, "Reading Table Version.", Color.Coral, True)
 
-        If DeviceInfo.intSections >= 1 Then
-            If Not ReadTableVersion("01", strTableVersion) Then
+        If HDMOD.DeviceInfo.intSections >= 1 Then
+            If Not HDMOD.ReadTableVersion("01", strTableVersion) Then
                 GoTo Read_ErrTag
             Else
                 txtENC1TableVer.Text = strTableVersion
             End If
         End If
 
-        If DeviceInfo.intSections >= 2 Then
-            If Not ReadTableVersion("02", strTableVersion) Then
+        If HDMOD.DeviceInfo.intSections >= 2 Then
+            If Not HDMOD.ReadTableVersion("02", strTableVersion) Then
                 GoTo Read_ErrTag
             Else
                 txtENC2TableVer.Text = strTableVersion
             End If
         End If
 
-        If DeviceInfo.intSections >= 3 Then
-            If Not ReadTableVersion("04", strTableVersion) Then
+        If HDMOD.DeviceInfo.intSections >= 3 Then
+            If Not HDMOD.ReadTableVersion("04", strTableVersion) Then
                 GoTo Read_ErrTag
             Else
                 txtENC3TableVer.Text = strTableVersion
             End If
         End If
 
-        If DeviceInfo.intSections >= 4 Then
-            If Not ReadTableVersion("08", strTableVersion) Then
+        If HDMOD.DeviceInfo.intSections >= 4 Then
+            If Not HDMOD.ReadTableVersion("08", strTableVersion) Then
                 GoTo Read_ErrTag
             Else
                 txtENC4TableVer.Text = strTableVersion
@@ -427,14 +427,14 @@ Read_ErrTag:
 
         MSG(strWait, "Selecting Channel " & intChannel, Color.Coral, True)
 
-        If intChannel < 0 Or intChannel > DeviceInfo.intSections Then
+        If intChannel < 0 Or intChannel > HDMOD.DeviceInfo.intSections Then
             Dim strMsg As String = "Channel " & intChannel & " is not supported."
             ' After the error message, control falls through to the failure status.
             AppErrMSG(strMsg)
         Else
             ' Channel 0 is selected first on every change, before the requested channel.
-            If Not PointMOD(0) Then GoTo ErrTag
-            If Not PointMOD(intChannel) Then GoTo ErrTag
+            If Not HDMOD.PointMOD(0) Then GoTo ErrTag
+            If Not HDMOD.PointMOD(intChannel) Then GoTo ErrTag
             ' The EDID and ENC indicators go back to gray for the newly selected channel.
             indProgEDID.BackColor = Color.Gray
             indProgENC.BackColor = Color.Gray
@@ -476,7 +476,7 @@ ErrTag:
         ' The indicator is orange while the call runs, green on success and red on failure. The
         ' EDID, ENC and activity handlers follow the same pattern.
         indResetENC.BackColor = Color.Orange
-        If Not ResetENC(int_Sel) Then
+        If Not HDMOD.ResetENC(int_Sel) Then
             GoTo ErrTag
         Else
             indResetENC.BackColor = Color.Green
@@ -502,7 +502,7 @@ ErrTag:
         MSG(strWait, "Programming EDID " & intChannel, Color.Coral, True)
 
         indProgEDID.BackColor = Color.Orange
-        If Not ProgEDID() Then
+        If Not HDMOD.ProgEDID() Then
             GoTo ErrTag
         Else
             indProgEDID.BackColor = Color.Green
@@ -528,7 +528,7 @@ ErrTag:
         MSG(strWait, "Programming ENC on Channel " & intChannel, Color.Coral, True)
 
         indProgENC.BackColor = Color.Orange
-        If Not ProgENC() Then
+        If Not HDMOD.ProgENC() Then
             GoTo ErrTag
         Else
             indProgENC.BackColor = Color.Green
@@ -555,7 +555,7 @@ ErrTag:
         MSG(strWait, "Reading ENC Activity " & intChannel, Color.Coral, True)
 
         indENCActivity.BackColor = Color.Orange
-        If Not GetENCActivity(intActivity) Then
+        If Not HDMOD.GetENCActivity(intActivity) Then
             GoTo ErrTag
         Else
             ' Activity 0 shows green and 1 shows red. Any other value is reported as an error and

@@ -118,7 +118,7 @@ xError:
 
                 Array.Clear(BytArr, 0, BytArr.Length) ' Initialize pin Array
                 lngLenLoop = UART.BytesToRead()
-                UART.Read(BytArr, 0, lngLenLoop)
+                If lngLenLoop > 0 Then UART.Read(BytArr, 0, lngLenLoop)
 
 
                 For ii = 0 To lngLenLoop - 1
@@ -147,7 +147,7 @@ xError:
 
         On Error GoTo xError
 
-        UART.ReadExisting()
+        If UART.BytesToRead > 0 Then UART.ReadExisting()
 
         FlushUart = True
 

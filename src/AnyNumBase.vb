@@ -1,0 +1,5 @@
+''' <summary>
+''' Number base helper held by MainForm, DVBLOCKClass and HDMODClass; none of its members is called.
+''' </summary>
+Public Class AnyNumBase
+End Class

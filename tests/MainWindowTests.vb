@@ -1,0 +1,78 @@
+Imports System.Reflection
+
+<Collection("UI")>
+Public Class MainWindowTests
+    Private ReadOnly UI As UI
+    Private ReadOnly F As MainForm
+
+    Public Sub New(ui As UI)
+        Me.UI = ui
+        F = ui.Form
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsWelcomeAndHidesLogos()
+        UI.Run(Sub()
+                   Assert.StartsWith("Welcome!", F.lblHDMOD1_LeftLabel.Text)
+                   Assert.False(F.picboxLogo1.Visible)
+                   Assert.False(F.cbxAdvancedMode.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PortDropDownListsTheSerialPorts()
+        UI.Run(Sub()
+                   GetType(ComboBox).GetMethod("OnDropDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F.cmbMainComPort, {EventArgs.Empty})
+                   Assert.Contains("/dev/ttyUSB-COM1", F.cmbMainComPort.Items.Cast(Of String))
+                   Assert.StartsWith("Please make sure that the com Port", F.lblHDMOD1_LeftLabel.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnknownPortFailsWithTheCodesMessage()
+        UI.Disconnect()
+        UI.Run(Sub() F.cmbMainComPort.Text = "/dev/ttyS0")
+        Assert.Equal("Cannot Open / Configure Communication Port: /dev/ttyS0", UI.Answer(Sub() UI.Click(F.cmdMainConnect), DialogResult.OK))
+        UI.Run(Sub() Assert.Equal("Failed", F.lblMainMSG.Text))
+    End Sub
+
+    <Fact>
+    Public Sub LogWindowShowsReportedLinesAndOpensAndCloses()
+        UI.Click(F.cmdMainOpenLogForm)
+        UI.Run(Sub()
+                   ReportLine("a reported line")
+                   Dim log As LogForm = ModConfig.My.MyProject.Forms.LogForm
+                   Assert.True(log.Visible)
+                   Assert.EndsWith("a reported line" & vbCrLf, log.txtLogBox.Text)
+                   Assert.False(F.cmdMainOpenLogForm.Enabled)
+               End Sub)
+        UI.Click(F.cmdMainCloseLogForm)
+        UI.Run(Sub()
+                   Assert.False(ModConfig.My.MyProject.Forms.LogForm.Visible)
+                   Assert.True(F.cmdMainOpenLogForm.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ModelPresetComposesAndDecomposesTheDeviceInfo()
+        UI.Disconnect()
+        UI.Run(Sub()
+                   F.cmbDevInfDevice2Set.Text = "MIRONO HDMOD-6F"
+                   Dim record As String = F.txtDeviceInfoString.Text
+                   Assert.Equal(184, record.Length)
+                   Assert.StartsWith("0000000033333333000000004D49524F4E4F", record)
+                   F.ResetDevInfData()
+                   F.txtDeviceInfoString.Text = record
+               End Sub)
+        UI.Click(F.cmdDeComposeDeviceInfoString)
+        UI.Run(Sub()
+                   Assert.Equal("MIRONO", F.txtDevInfVendor.Text)
+                   Assert.Equal("HDMOD-6F", F.txtDevInfModel.Text)
+                   Assert.Equal("HD DVB-T Modulator", F.txtDevInfDescription.Text)
+                   Assert.Equal("00", F.txtDevInfVendorID.Text)
+                   Assert.Equal("1", F.txtDevInfSections.Text)
+                   Assert.True(F.cbxDevInfA08.Checked And F.cbxDevInfB08.Checked)
+                   Assert.False(F.cbxDevInfA09.Checked)
+               End Sub)
+    End Sub
+End Class

@@ -1,0 +1,94 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs the program's main window, My.Forms.MainForm, on one thread that owns all the forms (Mono
+''' ticks Forms timers only there), with the program's own folder as working folder. Tests send
+''' their bodies to that thread.
+''' </summary>
+Public Class UI
+    Implements IDisposable
+
+    Public Shared ReadOnly AppFolder As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "bin", "Debug", "net48"))
+    Public Form As MainForm
+    Private ReadOnly Thread As Thread
+
+    Public Sub New()
+        Environment.CurrentDirectory = AppFolder
+        Dim shown As New ManualResetEventSlim()
+        Thread = New Thread(Sub()
+                                Form = ModConfig.My.MyProject.Forms.MainForm
+                                AddHandler Form.Shown, Sub() shown.Set()
+                                Application.Run(Form)
+                            End Sub)
+        Thread.SetApartmentState(ApartmentState.STA)
+        Thread.IsBackground = True
+        Thread.Start()
+        shown.Wait()
+    End Sub
+
+    Public Sub Run(body As Action)
+        Form.Invoke(body)
+    End Sub
+
+    Public Function Run(Of T)(body As Func(Of T)) As T
+        Return CType(Form.Invoke(body), T)
+    End Function
+
+    ''' <summary>Raises the control's Click event, as a user's click does.</summary>
+    Public Sub Click(control As Control)
+        Run(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty}))
+    End Sub
+
+    ''' <summary>
+    ''' Starts body, answers the first message box it shows with the given result and returns that
+    ''' box's text once body has ended; Nothing when no box came.
+    ''' </summary>
+    Public Function Answer(body As Action, result As DialogResult, Optional seconds As Integer = 60) As String
+        Dim pending As IAsyncResult = Form.BeginInvoke(body)
+        Dim text As String = Nothing
+        Dim until As Date = Now.AddSeconds(seconds)
+        While text Is Nothing And Not pending.IsCompleted And Now < until
+            Thread.Sleep(200)
+            text = Run(Function()
+                           For Each f As Form In Application.OpenForms
+                               If f.GetType().Name = "MessageBoxForm" Then
+                                   Dim field = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                   f.DialogResult = result
+                                   Return CStr(field.GetValue(f))
+                               End If
+                           Next
+                           Return Nothing
+                       End Function)
+        End While
+        Form.EndInvoke(pending)
+        Return text
+    End Function
+
+    ''' <summary>Connects to the device stand-in on the given port, as Connect does.</summary>
+    Public Sub Connect(Optional port As String = "/dev/ttyUSB-COM1")
+        If Run(Function() booCommAdapterClassIsOpen And strComPortName = port) Then Return
+        Disconnect()
+        Run(Sub() Form.cmbMainComPort.Text = port)
+        Click(Form.cmdMainConnect)
+        Assert.True(Run(Function() booCommAdapterClassIsOpen))
+    End Sub
+
+    Public Sub Disconnect()
+        If Run(Function() booCommAdapterClassIsOpen) Then Click(Form.cmdMainDisconnect)
+    End Sub
+
+    Public Function Log() As String
+        Return Run(Function() ModConfig.My.MyProject.Forms.LogForm.txtLogBox.Text)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Run(Sub() Form.Close())
+    End Sub
+End Class
+
+<CollectionDefinition("UI")>
+Public Class UICollection
+    Implements ICollectionFixture(Of UI)
+End Class
