@@ -729,7 +729,7 @@ Partial Class MainForm
         Me.cmbDevInfDevice2Set.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbDevInfDevice2Set.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.cmbDevInfDevice2Set.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cmbDevInfDevice2Set.Items.AddRange(New Object() {"MIRONO HDMOD-6F", "MIRONO HDMOD-6S", "MIRONO HDMOD-6L", "MIRONO HDMOD-Q1", "PELROMEX 287544", "PELROMEX 287546", "NORDAX MOD-HDMI L", "NORDAX MOD-HDMI Q", "HDMOD-Q1 Tester"})
+        Me.cmbDevInfDevice2Set.Items.AddRange(New Object() {"MIRONO HDMOD-6F", "MIRONO HDMOD-6S", "MIRONO HDMOD-6L", "MIRONO HDMOD-Q1", "PELROMEX 287544", "PELROMEX 287546", "SPACE MOD-HDMI L", "SPACE MOD-HDMI Q", "HDMOD-Q1 Tester"})
         Me.cmbDevInfDevice2Set.Location = New System.Drawing.Point(584, 216)
         Me.cmbDevInfDevice2Set.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
         Me.cmbDevInfDevice2Set.Name = "cmbDevInfDevice2Set"

@@ -9,6 +9,8 @@ Imports System.Threading.Tasks
 Public Class ProtocolTests
     Private ReadOnly UI As UI
 
+    Private Shared ReadOnly Links As String() = {"/dev/ttyUSB-COM9", "/tmp/modconfig-peer"}
+
     Public Sub New(ui As UI)
         Me.UI = ui
     End Sub
@@ -16,6 +18,7 @@ Public Class ProtocolTests
     <Fact>
     Public Sub BadRepliesFailTheTransaction()
         UI.Disconnect()
+        Array.ForEach(Links, AddressOf File.Delete)
         Dim socat As Process = Process.Start("socat", "pty,link=/dev/ttyUSB-COM9,raw,echo=0 pty,link=/tmp/modconfig-peer,raw,echo=0")
         Try
             While Not (File.Exists("/dev/ttyUSB-COM9") And File.Exists("/tmp/modconfig-peer"))
@@ -53,6 +56,7 @@ Public Class ProtocolTests
             End Using
         Finally
             socat.Kill()
+            Array.ForEach(Links, AddressOf File.Delete)
         End Try
     End Sub
 

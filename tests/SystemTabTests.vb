@@ -222,4 +222,13 @@ Public Class SystemTabTests
         UI.Click(F.cmdHDMOD1_GetATT)
         UI.Run(Sub() Assert.Equal("0", F.cmbHDMOD1ATT.Text))
     End Sub
+
+    <Fact>
+    Public Sub AdvancedModeStaysLockedWithoutItsFile()
+        UI.Run(Sub()
+                   GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.lblMainAdapterStatus, {EventArgs.Empty})
+                   Assert.Equal({"tabBasic", "tabAbout"}, F.TabCtrl.TabPages.Cast(Of TabPage).Select(Function(t) t.Name))
+                   Assert.False(F.cmdHDMOD1_Reboot_Defaults.Visible)
+               End Sub)
+    End Sub
 End Class

@@ -42,28 +42,31 @@ Public Class UI
     End Sub
 
     ''' <summary>
-    ''' Starts body, answers the first message box it shows with the given result and returns that
-    ''' box's text once body has ended; Nothing when no box came.
+    ''' Starts body, answers every message box it shows with the given result, enters the given
+    ''' path in any file dialog it opens and accepts it, and returns the boxes' texts, one a line,
+    ''' once body has ended; Nothing when no box came.
     ''' </summary>
-    Public Function Answer(body As Action, result As DialogResult, Optional seconds As Integer = 60) As String
+    Public Function Answer(body As Action, result As DialogResult, Optional path As String = Nothing) As String
         Dim pending As IAsyncResult = Form.BeginInvoke(body)
-        Dim text As String = Nothing
-        Dim until As Date = Now.AddSeconds(seconds)
-        While text Is Nothing And Not pending.IsCompleted And Now < until
+        Dim texts As New List(Of String)
+        While Not pending.IsCompleted
             Thread.Sleep(200)
-            text = Run(Function()
-                           For Each f As Form In Application.OpenForms
-                               If f.GetType().Name = "MessageBoxForm" Then
-                                   Dim field = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                   f.DialogResult = result
-                                   Return CStr(field.GetValue(f))
-                               End If
-                           Next
-                           Return Nothing
-                       End Function)
+            Dim text As String = Run(Function()
+                                         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                             If f.GetType().Name = "MessageBoxForm" And f.DialogResult = DialogResult.None Then
+                                                 f.DialogResult = result
+                                                 Return CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                                             ElseIf f.GetType().Name = "DialogForm" And f.Visible Then
+                                                 f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                                                 f.AcceptButton.PerformClick()
+                                             End If
+                                         Next
+                                         Return Nothing
+                                     End Function)
+            If text IsNot Nothing Then texts.Add(text)
         End While
         Form.EndInvoke(pending)
-        Return text
+        Return If(texts.Count = 0, Nothing, String.Join(vbLf, texts))
     End Function
 
     ''' <summary>Connects to the device stand-in on the given port, as Connect does.</summary>
