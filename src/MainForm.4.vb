@@ -349,6 +349,7 @@ Partial Public Class MainForm
             cmdComposeDeviceInfoString_Click(sender, e)
 
         Else
+            HDMOD.DeviceInfo.booDeviceWithOldFWVersion = False
             txtDeviceInfoString.Text = HDMOD.DeviceInfo.strDeviceInfoString
         End If
 

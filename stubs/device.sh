@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# Stand-in launcher, not part of ModConfig: builds what is missing of the device stand-in
+# Stand-in launcher, not part of ModConfig: builds what is missing or stale of the device stand-in
 # (DeviceStandIn) and the pty shim (ptyshim.so), puts the outside-program stand-ins beside
 # ModConfig.exe, starts the device stand-in behind a pseudo-terminal with socat, runs the given
 # command with LD_PRELOAD set so that Mono can open that pty as a serial port, and stops socat.
@@ -19,8 +19,8 @@ while [ $# -gt 0 ]; do
 done
 out="$here/bin"
 mkdir -p "$out"
-[ -f "$out/ptyshim.so" ] || gcc -shared -fPIC -o "$out/ptyshim.so" "$here/ptyshim.c" -ldl
-[ -f "$out/DeviceStandIn.exe" ] || dotnet build -nologo -v q -o "$out" "$here/DeviceStandIn/DeviceStandIn.vbproj" >&2
+[ "$out/ptyshim.so" -nt "$here/ptyshim.c" ] || gcc -shared -fPIC -o "$out/ptyshim.so" "$here/ptyshim.c" -ldl
+[ "$out/DeviceStandIn.exe" -nt "$here/DeviceStandIn/DeviceStandIn.vb" ] || dotnet build -nologo -v q -o "$out" "$here/DeviceStandIn/DeviceStandIn.vbproj" >&2
 app="$here/../src/bin/Debug/net48"
 if [ -d "$app" ]; then
   for f in "$here"/outside/*; do cp "$f" "$app/"; chmod +x "$app/$(basename "$f")"; done

@@ -63,7 +63,8 @@ Public Class ProtocolTests
     ' Waits for the request to arrive, then answers it with the given hex bytes.
     Private Shared Sub Reply(peer As FileStream, hex As String)
         Dim request(63) As Byte
-        peer.Read(request, 0, request.Length)
+        Do
+        Loop Until request(peer.Read(request, 0, request.Length) - 1) = &H3
         Dim bytes As Byte() = Enumerable.Range(0, hex.Length \ 2).Select(Function(i) Convert.ToByte(hex.Substring(2 * i, 2), 16)).ToArray()
         peer.Write(bytes, 0, bytes.Length)
         peer.Flush()

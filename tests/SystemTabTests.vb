@@ -40,17 +40,13 @@ Public Class SystemTabTests
     <Fact>
     Public Sub MonitorRunsReadEverythingAndCount()
         UI.Click(F.cmdMainStartMonitorTimer)
-        Threading.Thread.Sleep(13000)
+        UI.WaitFor(Function() F.txtMainMonitorCounter.Text = "1", 30)
         UI.Click(F.cmdMainStartMonitorTimer)
-        UI.Run(Sub()
-                   Assert.Equal("1", F.txtMainMonitorCounter.Text)
-                   Assert.Equal("0", F.txtMainMonitorErrorCounter.Text)
-               End Sub)
+        UI.Run(Sub() Assert.Equal("0", F.txtMainMonitorErrorCounter.Text))
         Dim before As Integer = UI.Log().Length
         UI.Click(F.cmdMainStartMonitorTimer_38400)
-        Threading.Thread.Sleep(11500)
+        UI.WaitFor(Function() ModConfig.My.MyProject.Forms.LogForm.txtLogBox.Text.Substring(before).Contains("Resp3 = "), 30)
         UI.Click(F.cmdMainStartMonitorTimer_38400)
-        Assert.Contains("Resp3 = ", UI.Log().Substring(before))
     End Sub
 
     <Fact>
@@ -229,6 +225,35 @@ Public Class SystemTabTests
                    GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.lblMainAdapterStatus, {EventArgs.Empty})
                    Assert.Equal({"tabBasic", "tabAbout"}, F.TabCtrl.TabPages.Cast(Of TabPage).Select(Function(t) t.Name))
                    Assert.False(F.cmdHDMOD1_Reboot_Defaults.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SWUpdateDisconnectsAndLaunchesTheBootloader()
+        Dim boxes As String = UI.Answer(Sub() UI.Click(F.cmdHDMOD1_SWUpdate), DialogResult.OK)
+        Assert.StartsWith("You are about to perform a SW update.", boxes)
+        Assert.DoesNotContain("was not found", boxes)
+        UI.Run(Sub()
+                   Assert.StartsWith("SW Update Instructions", F.txtNoteBoard.Text)
+                   Assert.False(booCommAdapterClassIsOpen)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OldFirmwareGetsTheFixedRecordWithTheEncodersVendorUntilTheNextConnect()
+        UI.Disconnect()
+        UI.Run(Sub() F.cmbMainComPort.Text = "/dev/ttyUSB-COM3")
+        Assert.Equal("The connected device, with HW version = 1010, is not fully supported by this application.", UI.Answer(Sub() UI.Click(F.cmdMainConnect), DialogResult.OK))
+        UI.Run(Sub()
+                   Assert.Equal("MIRONO", F.txtDevInfVendor.Text)
+                   Assert.Equal("Model Unknown", F.lblAboutModel.Text)
+                   Assert.Equal("1010", F.txtHDMOD1HWVer.Text)
+                   Assert.StartsWith("A device with old FW version has been detected.", F.txtNoteBoard.Text)
+               End Sub)
+        UI.Connect()
+        UI.Run(Sub()
+                   Assert.Equal("Model HDMOD-6F", F.lblAboutModel.Text)
+                   Assert.StartsWith("A valid device has been detected.", F.txtNoteBoard.Text)
                End Sub)
     End Sub
 End Class

@@ -157,17 +157,6 @@ Public Class TesterTests
     End Sub
 
     <Fact>
-    Public Sub SWUpdateDisconnectsAndLaunchesTheBootloader()
-        Dim boxes As String = UI.Answer(Sub() UI.Click(F.cmdHDMOD1_SWUpdate), DialogResult.OK)
-        Assert.StartsWith("You are about to perform a SW update.", boxes)
-        Assert.DoesNotContain("was not found", boxes)
-        UI.Run(Sub()
-                   Assert.StartsWith("SW Update Instructions", F.txtNoteBoard.Text)
-                   Assert.False(booCommAdapterClassIsOpen)
-               End Sub)
-    End Sub
-
-    <Fact>
     Public Sub CpuHexFileChooserFillsThePathBox()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "modconfig-cpu.hex")
         IO.File.WriteAllText(path, ":00000001FF" & vbLf)

@@ -69,6 +69,15 @@ Public Class UI
         Return If(texts.Count = 0, Nothing, String.Join(vbLf, texts))
     End Function
 
+    ''' <summary>Waits until the condition, checked on the forms' thread, holds.</summary>
+    Public Sub WaitFor(condition As Func(Of Boolean), seconds As Integer)
+        Dim until As Date = Now.AddSeconds(seconds)
+        While Not Run(condition)
+            Assert.True(Now < until, "timed out")
+            Thread.Sleep(200)
+        End While
+    End Sub
+
     ''' <summary>Connects to the device stand-in on the given port, as Connect does.</summary>
     Public Sub Connect(Optional port As String = "/dev/ttyUSB-COM1")
         If Run(Function() booCommAdapterClassIsOpen And strComPortName = port) Then Return

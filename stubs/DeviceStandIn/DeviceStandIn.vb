@@ -4,7 +4,7 @@
 ' (02, payload length in 2 bytes, command, payload, 03; the reply echoes the command), and keeps
 ' the settings that the Apply commands write so that the matching Get reads them back.
 ' Start: DeviceStandIn.exe [HW version [device info record in hex [serial number]]], "-" keeping
-' the stand-in's own value.
+' the stand-in's own value; a record of "none" makes an old firmware that has no device info.
 Imports System.Collections.Generic
 Imports System.IO
 Imports System.Text
@@ -21,7 +21,7 @@ Module DeviceStandIn
 
     Sub Main(args As String())
         If args.Length > 0 AndAlso args(0) <> "-" Then HWVersion = args(0)
-        DeviceInfo = If(args.Length > 1 AndAlso args(1) <> "-", FromHex(args(1)), DefaultDeviceInfo())
+        DeviceInfo = If(args.Length > 1 AndAlso args(1) <> "-", If(args(1) = "none", Nothing, FromHex(args(1))), DefaultDeviceInfo())
         If args.Length > 2 AndAlso args(2) <> "-" Then SerialNumber = args(2)
         FactoryDefaults()
         Dim input As Stream = Console.OpenStandardInput()
@@ -102,6 +102,7 @@ Module DeviceStandIn
                 If p.Length = 1 Then section = CInt(Math.Log(Math.Max(1, CInt(p(0))), 2))
                 Return If(TableHeaders.ContainsKey(section), TableHeaders(section), New Byte(5) {})
             Case &H96
+                If DeviceInfo Is Nothing Then Return Nothing
                 If p.Length = 0 Then Return DeviceInfo
                 DeviceInfo = p : Return ok
         End Select
@@ -136,10 +137,10 @@ Module DeviceStandIn
         Return info
     End Function
 
-    ' Encoder FW 1 with the record's vendor ID, encoder FW version 85, playing.
+    ' Encoder FW 1 with the record's vendor ID (00 without a record), encoder FW version 85, playing.
     Private Function EncoderDetails() As Byte()
         Dim details(41) As Byte
-        details(5) = CByte(&H10 Or (DeviceInfo(44) And &HF))
+        details(5) = CByte(&H10 Or If(DeviceInfo Is Nothing, 0, DeviceInfo(44) And &HF))
         details(6) = &H85 : details(9) = 2
         Encoding.ASCII.GetBytes("ENC-HD01").CopyTo(details, 18)
         details(26) = 1 : details(27) = 5
