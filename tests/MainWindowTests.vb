@@ -74,5 +74,10 @@ Public Class MainWindowTests
                    Assert.True(F.cbxDevInfA08.Checked And F.cbxDevInfB08.Checked)
                    Assert.False(F.cbxDevInfA09.Checked)
                End Sub)
+        For i As Integer = 0 To UI.Run(Function() F.cmbDevInfDevice2Set.Items.Count) - 1
+            Dim index As Integer = i
+            Assert.Null(UI.Answer(Sub() F.cmbDevInfDevice2Set.SelectedIndex = index, DialogResult.OK))
+            UI.Run(Sub() Assert.Equal(184, F.txtDeviceInfoString.Text.Length))
+        Next
     End Sub
 End Class

@@ -4,7 +4,8 @@
 ' (02, payload length in 2 bytes, command, payload, 03; the reply echoes the command), and keeps
 ' the settings that the Apply commands write so that the matching Get reads them back.
 ' Start: DeviceStandIn.exe [HW version [device info record in hex [serial number]]], "-" keeping
-' the stand-in's own value; a record of "none" makes an old firmware that has no device info.
+' the stand-in's own value; a record of "tester" is a one-section tester's, and "none" makes an old
+' firmware that has no device info.
 Imports System.Collections.Generic
 Imports System.IO
 Imports System.Text
@@ -21,7 +22,11 @@ Module DeviceStandIn
 
     Sub Main(args As String())
         If args.Length > 0 AndAlso args(0) <> "-" Then HWVersion = args(0)
-        DeviceInfo = If(args.Length > 1 AndAlso args(1) <> "-", If(args(1) = "none", Nothing, FromHex(args(1))), DefaultDeviceInfo())
+        Select Case If(args.Length > 1, args(1), "-")
+            Case "-", "tester" : DeviceInfo = DeviceInfoRecord(args.Length > 1 AndAlso args(1) = "tester")
+            Case "none" : DeviceInfo = Nothing
+            Case Else : DeviceInfo = FromHex(args(1))
+        End Select
         If args.Length > 2 AndAlso args(2) <> "-" Then SerialNumber = args(2)
         FactoryDefaults()
         Dim input As Stream = Console.OpenStandardInput()
@@ -125,15 +130,16 @@ Module DeviceStandIn
         Registers.Clear()
     End Sub
 
-    ' A single-section MIRONO modulator with all features present and enabled.
-    Private Function DefaultDeviceInfo() As Byte()
+    ' A single-section MIRONO record: a modulator with all features present and enabled, or a
+    ' tester with none (the "HDMOD-Q1 Tester" preset with one section).
+    Private Function DeviceInfoRecord(tester As Boolean) As Byte()
         Dim info(91) As Byte
         Encoding.ASCII.GetBytes(HWVersion).CopyTo(info, 0)
-        For i As Integer = 4 To 7 : info(i) = &H33 : Next
+        For i As Integer = 4 To 7 : info(i) = If(tester, CByte(0), CByte(&H33)) : Next
         Encoding.ASCII.GetBytes("MIRONO").CopyTo(info, 12)
-        Encoding.ASCII.GetBytes("HDMOD-6F").CopyTo(info, 28)
+        Encoding.ASCII.GetBytes(If(tester, "Q1 Tester", "HDMOD-6F")).CopyTo(info, 28)
         info(44) = 0 : info(45) = 1
-        Encoding.ASCII.GetBytes("HD DVB-T Modulator").CopyTo(info, 60)
+        Encoding.ASCII.GetBytes(If(tester, "HDMOD-Q1 Tester", "HD DVB-T Modulator")).CopyTo(info, 60)
         Return info
     End Function
 
