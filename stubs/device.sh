@@ -3,7 +3,7 @@
 # (DeviceStandIn) and the pty shim (ptyshim.so), puts the outside-program stand-ins beside
 # ModConfig.exe, starts the device stand-in behind a pseudo-terminal with socat, runs the given
 # command with LD_PRELOAD set so that Mono can open that pty as a serial port, and stops socat.
-# Usage: stubs/device.sh [--port PATH] [--hw HWVER] [--info HEX] [--serial SN] COMMAND [ARGS...]
+# Usage: stubs/device.sh [--port PATH] [--hw HWVER] [--info HEX|tester|none] [--serial SN] COMMAND [ARGS...]
 # (--port defaults to /dev/ttyUSB-COM1; identity options left out keep the stand-in's own.)
 set -eu
 here=$(cd "$(dirname "$0")" && pwd)
@@ -22,9 +22,9 @@ mkdir -p "$out"
 [ "$out/ptyshim.so" -nt "$here/ptyshim.c" ] || gcc -shared -fPIC -o "$out/ptyshim.so" "$here/ptyshim.c" -ldl
 [ "$out/DeviceStandIn.exe" -nt "$here/DeviceStandIn/DeviceStandIn.vb" ] || dotnet build -nologo -v q -o "$out" "$here/DeviceStandIn/DeviceStandIn.vbproj" >&2
 app="$here/../src/bin/Debug/net48"
-if [ -d "$app" ]; then
-  for f in "$here"/outside/*; do cp "$f" "$app/"; chmod +x "$app/$(basename "$f")"; done
-fi
+mkdir -p "$app"
+cp -p "$here"/outside/* "$app/"
+rm -f "$port"
 socat pty,link="$port",raw,echo=0 EXEC:"mono $out/DeviceStandIn.exe ${identity[0]:--} ${identity[1]:--} ${identity[2]:--}" &
 socat_pid=$!
 trap 'kill $socat_pid 2>/dev/null || true' EXIT
