@@ -12,19 +12,19 @@ Public Class UI
 
     Public Shared ReadOnly AppFolder As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "bin", "Debug", "net48"))
     Public Form As MainForm
-    Private ReadOnly Thread As Thread
+    Private ReadOnly FormsThread As Thread
 
     Public Sub New()
         Environment.CurrentDirectory = AppFolder
         Dim shown As New ManualResetEventSlim()
-        Thread = New Thread(Sub()
-                                Form = ModConfig.My.MyProject.Forms.MainForm
-                                AddHandler Form.Shown, Sub() shown.Set()
-                                Application.Run(Form)
-                            End Sub)
-        Thread.SetApartmentState(ApartmentState.STA)
-        Thread.IsBackground = True
-        Thread.Start()
+        FormsThread = New Thread(Sub()
+                                      Form = ModConfig.My.MyProject.Forms.MainForm
+                                      AddHandler Form.Shown, Sub() shown.Set()
+                                      Application.Run(Form)
+                                  End Sub)
+        FormsThread.SetApartmentState(ApartmentState.STA)
+        FormsThread.IsBackground = True
+        FormsThread.Start()
         shown.Wait()
     End Sub
 
