@@ -1471,8 +1471,10 @@ L_ErrHandler:
                 TxSettings.Mode = "2k"
             Case 1
                 TxSettings.Mode = "8k"
+            Case 2
+                TxSettings.Mode = "4k"
             Case Else
-                TxSettings.Modulation = "Invalid"
+                TxSettings.Mode = "Invalid"
         End Select
 
         'Code Rate (FEC)

@@ -66,7 +66,7 @@ Public Class SystemTabTests
 
     <Fact>
     Public Sub DvbtApplyThenReadReturnsTheAppliedValues()
-        For Each setting In {({"45", "8MHz", "8k", "QAM-16", "666"}), ({"8", "7MHz", "2k", "QPSK", "198.5"})}
+        For Each setting In {({"45", "8MHz", "4k", "QAM-16", "666"}), ({"8", "7MHz", "2k", "QPSK", "198.5"})}
             UI.Run(Sub()
                        F.cmbHDMOD1TxChannel.Text = setting(0)
                        F.cmbHDMOD1Bandwidth.Text = setting(1)
@@ -77,6 +77,7 @@ Public Class SystemTabTests
             UI.Run(Sub()
                        F.cmbHDMOD1TxChannel.SelectedIndex = -1
                        F.cmbHDMOD1Mode.SelectedIndex = -1
+                       F.cmbHDMOD1Modulation.Text = "QAM-64"
                    End Sub)
             UI.Click(F.cmdHDMOD1_GetTx)
             UI.Run(Sub()
