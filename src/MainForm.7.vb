@@ -232,10 +232,6 @@ ErrTag:
                 Exit Sub
         End Select
 
-        ' When sender is cmdCompleteDevice there is no confirmation and intDestENC stays 0, so the
-        ' destination is formatted from 0.
-        If Not sender.Equals(cmdCompleteDevice) Then
-
             'Inform the user where the Table is being sent
             Dim strSendingTable As String = "The Table will be uploaded to the following Encoders:" & ControlChars.NewLine
 
@@ -260,6 +256,8 @@ ErrTag:
 
             ' The prompt is shown even when no encoder is selected. In that case the list is empty
             ' and the mask is 0.
+        ' When sender is cmdCompleteDevice there is no confirmation.
+        If Not sender.Equals(cmdCompleteDevice) Then
             Dim intUserSel As Integer = MsgBox(strSendingTable, MsgBoxStyle.OkCancel)
             If intUserSel = MsgBoxResult.Cancel Then
                 Exit Sub
