@@ -139,9 +139,8 @@ L0:
         Next
 
         If Not HDMOD.PointMOD(0) Then GoTo L0
-        ' Activity is read only when EDID programming is enabled, and only for the sections
-        ' checked above.
-        If cbxProgEN_EDID.CheckState = CheckState.Checked Then
+        ' Activity is read only when its box is ticked, and only for the sections checked above.
+        If cbxProgEN_Activity.CheckState = CheckState.Checked Then
             ' reading ENC Activity
             For intCurrentSection = 1 To HDMOD.DeviceInfo.intSections
                 CurrentProgEnSection = TabCtrl.TabPages("tabProg").Controls("cbxProgEN_MOD" & intCurrentSection)
