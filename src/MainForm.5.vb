@@ -516,6 +516,21 @@ ApplySerialNoError:
         MSG(strFailed, "", Color.Coral, False)
     End Sub
 
+    Private Sub cmdSystemGet_Click(sender As Object, e As EventArgs) Handles cmdSystemGet.Click
+        'Check Connection, if fails abort
+        If Not CheckAdapter() Then Exit Sub
+
+        MSG(strWait, "Reading SYS Settings", Color.Coral, True)
+        If Not HDMOD.GetDeviceInfo Then
+            MSG(strFailed, "", Color.Coral, False)
+            Exit Sub
+        End If
+        txtDeviceInfoString.Text = HDMOD.DeviceInfo.strDeviceInfoString
+        Call cmdDeComposeDeviceInfoString_Click(sender, e)
+
+        MSG(strDone, "", Color.YellowGreen, True)
+    End Sub
+
     ''' <summary>
     ''' The production finish steps run in this order: upload the table, apply device info, restore
     ''' factory settings, write the serial number, then disconnect. The serial number is written

@@ -36,6 +36,22 @@ Public Class TesterTests
     End Sub
 
     <Fact>
+    Public Sub GetAllAndDeComposeFillsTheFieldsFromTheDevice()
+        UI.Run(Sub()
+                   F.txtDeviceInfoString.Text = ""
+                   F.txtDevInfModel.Text = ""
+                   F.txtDevInfSections.Text = ""
+               End Sub)
+        UI.Click(F.cmdSystemGet)
+        UI.Run(Sub()
+                   Assert.Equal(184, F.txtDeviceInfoString.Text.Length)
+                   Assert.Equal("Q1 Tester", F.txtDevInfModel.Text)
+                   Assert.Equal("1", F.txtDevInfSections.Text)
+                   Assert.Equal("Done", F.lblMainMSG.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ModRegisterWriteThenReadAndModTest()
         For Each value In {"1234", "00A5"}
             UI.Run(Sub()
@@ -99,7 +115,10 @@ Public Class TesterTests
 
     <Fact>
     Public Sub CompleteDeviceWritesTableInfoDefaultsAndSerialThenDisconnects()
-        UI.Run(Sub() F.cmbHDMOD1_Upload_Table.Text = "Table 5")
+        UI.Run(Sub()
+                   F.cmbHDMOD1_Upload_Table.Text = "Table 5"
+                   F.cbxTableToENC1.Checked = True
+               End Sub)
         Dim before As Integer = UI.Log().Length
         UI.Click(F.cmdCompleteDevice)
         UI.Run(Sub()
@@ -107,9 +126,12 @@ Public Class TesterTests
                    Assert.False(booCommAdapterClassIsOpen)
                End Sub)
         Dim log As String = UI.Log().Substring(before)
-        For Each sent In {"0201AB8800000500000000", "02005C96", "0200008303", "02000C85" & String.Concat(Enumerable.Repeat("31", 10)) & "232303"}
+        For Each sent In {"0201AB8801000500000000", "02005C96", "0200008303", "02000C85" & String.Concat(Enumerable.Repeat("31", 10)) & "232303"}
             Assert.Contains("Command sent via Port " & Port & ": " & sent, log)
         Next
+        UI.Connect(Port)
+        UI.Click(F.cmdGetTableVersionAll)
+        UI.Run(Sub() Assert.Equal("5.0.0", F.txtENC1TableVer.Text))
     End Sub
 
     <Fact>
@@ -139,21 +161,26 @@ Public Class TesterTests
     End Sub
 
     <Fact>
-    Public Sub ProgramAllProgramsTheTickedSectionAndTheHost()
-        UI.Run(Sub()
-                   F.cbxProgEN_MOD1.Checked = True
-                   F.cbxProgEN_EDID.Checked = True
-                   F.cbxProgEN_ENC.Checked = True
-                   F.cbxProgHostFW.Checked = True
-               End Sub)
-        UI.Click(F.cmdProgAll)
-        UI.Run(Sub()
-                   For Each indicator In {F.indProgEDID1, F.indProgENC1, F.indProgENCActivity1, F.indProgHostFW}
-                       Assert.Equal(Color.Green, indicator.BackColor)
-                   Next
-                   Assert.Equal(Color.Gray, F.indProgEDID2.BackColor)
-                   Assert.Equal("Done", F.lblMainMSG.Text)
-               End Sub)
+    Public Sub ProgramAllRunsTheTickedStepsForTheTickedSectionAndTheHost()
+        For Each edid In {True, False}
+            UI.Run(Sub()
+                       F.cbxProgEN_MOD1.Checked = True
+                       F.cbxProgEN_EDID.Checked = edid
+                       F.cbxProgEN_ENC.Checked = True
+                       F.cbxProgEN_Activity.Checked = Not edid
+                       F.cbxProgHostFW.Checked = True
+                   End Sub)
+            UI.Click(F.cmdProgAll)
+            UI.Run(Sub()
+                       For Each indicator In {F.indProgENC1, F.indProgHostFW}
+                           Assert.Equal(Color.Green, indicator.BackColor)
+                       Next
+                       Assert.Equal(If(edid, Color.Green, Color.Gray), F.indProgEDID1.BackColor)
+                       Assert.Equal(If(edid, Color.Gray, Color.Green), F.indProgENCActivity1.BackColor)
+                       Assert.Equal(Color.Gray, F.indProgEDID2.BackColor)
+                       Assert.Equal("Done", F.lblMainMSG.Text)
+                   End Sub)
+        Next
     End Sub
 
     <Fact>
