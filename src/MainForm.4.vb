@@ -305,6 +305,9 @@ Partial Public Class MainForm
         ' Now request Serial Number. If this step succeeds, then the device will become authorised for basic and / or advanced mode, depending on the serial number.
         If Not HDMOD.GetSerialNumber() Then
             MsgBox("No valid device has been detected on this serial port.")
+            booGlobalError = True
+            cmdMainDisconnect_Click(sender, e)
+            MSG(strFailed, "", Color.Coral, False)
             Exit Sub
         End If
 
@@ -340,7 +343,7 @@ Partial Public Class MainForm
                 MSG(strFailed, "", Color.Coral, False)
                 Exit Sub
             End If
-            txtDevInfVendorID.Text = HDMOD.SYSSettings.VendorID_fromENC
+            txtDevInfVendorID.Text = Hex(HDMOD.SYSSettings.VendorID_fromENC)
             txtDevInfVendor.Text = VendorNameFromVendorID(HDMOD.SYSSettings.VendorID_fromENC)
             ' The section count is the second HW version character plus one. For example, "1010"
             ' gives 0 + 1 = 1 section and "1230" gives 2 + 1 = 3. That character must be a digit

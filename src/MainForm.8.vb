@@ -68,6 +68,8 @@ L0:
         ' Release code 0, as in cmdResetHost_Click, is sent before the script runs.
         If HDMOD.ResetHost(0) = False Then GoTo L0
         shellOut = Shell(ProgRoutine, AppWinStyle.NormalFocus, True, 10000)
+        ' Shell returns 0 once the script has ended, and its process ID when the wait ran out.
+        If shellOut <> 0 Then GoTo L0
 
         ' All done
         IndProg.BackColor = Color.Green
@@ -173,6 +175,7 @@ L0:
             ProgRoutine = "PIC Program.cmd"
             ' Shell waits up to 10 000 ms for the script to exit before returning.
             ShellOutHost = Shell(ProgRoutine, AppWinStyle.NormalFocus, True, 10000)
+            If ShellOutHost <> 0 Then GoTo L0
             IndProag.BackColor = Color.Green
         End If
 
@@ -275,9 +278,10 @@ L1:
             intHWVersion = CType(CurrentCMBHWVersion.Text, Integer)
             intHWEnabled = CType(IIf(CurrentCBXHWEnabled.CheckState = CheckState.Checked, 1, 0), Integer)
             intHWPresent = CType(IIf(CurrentCBXHWPresent.CheckState = CheckState.Checked, 1, 0), Integer)
-            ' Nibble layout: bit 0 present, bit 1 enabled, bits 2-3 version. Example: version 2,
-            ' enabled and present gives 1 + 2 + 8 = 11, written as "B".
-            intDevInfoNibbleValue = 2 ^ 0 * intHWPresent + 2 ^ 1 * intHWEnabled + 2 ^ 2 * intHWVersion
+            ' Nibble layout: bit 0 enabled, bit 1 present, bits 2-3 version, as
+            ' AnalyzeHWConfigurationNibble reads it. Example: version 2, enabled and present gives
+            ' 1 + 2 + 8 = 11, written as "B".
+            intDevInfoNibbleValue = 2 ^ 0 * intHWEnabled + 2 ^ 1 * intHWPresent + 2 ^ 2 * intHWVersion
             strDevInfoNibbleValue = Hex(intDevInfoNibbleValue)
             strDevInfo = strDevInfo & strDevInfoNibbleValue
         Next
@@ -289,7 +293,7 @@ L1:
         Dim intLenVendorActulaChars As Integer = CType(Len(strVendorASCII) / 2, Integer)
 
         If intLenVendorActulaChars >= LenVendor Then  ' trim...
-            strVendorASCII = Strings.Left(strVendorASCII, 2 * (LenVendor - 1))
+            strVendorASCII = Strings.Left(strVendorASCII, 2 * LenVendor)
         Else  ' pad
             ' Two hex characters per input character, as the halving above assumes. A 3-character
             ' vendor gets 12 pad pairs to reach 30 characters, and the "00" terminator below
@@ -308,7 +312,7 @@ L1:
         Dim intLenModelActulaChars As Integer = CType(Len(strModelASCII) / 2, Integer)
 
         If intLenModelActulaChars >= LenModel Then  ' trim...
-            strModelASCII = Strings.Left(strModelASCII, 2 * (LenModel - 1))
+            strModelASCII = Strings.Left(strModelASCII, 2 * LenModel)
         Else  ' pad
             Dim intnoOfPadZeros As Integer = LenModel - intLenModelActulaChars
             For intnextNo As Integer = 1 To intnoOfPadZeros
@@ -318,8 +322,8 @@ L1:
 
         strDevInfo = strDevInfo + strModelASCII + "00"
 
-        ' Vendor ID
-        Dim strVendorIDFromGUI As String = FormatRegister(Hex(txtDevInfVendorID.Text), "hex", 1)
+        ' Vendor ID, hex text as decompose writes it
+        Dim strVendorIDFromGUI As String = FormatRegister(txtDevInfVendorID.Text, "hex", 1)
         strDevInfo += strVendorIDFromGUI
 
         'Number of devices...
@@ -338,7 +342,7 @@ L1:
         Dim intLenDescriptionActulaChars As Integer = CType(Len(strDescriptionASCII) / 2, Integer)
 
         If intLenDescriptionActulaChars >= LenDescription Then  ' trim...
-            strDescriptionASCII = Strings.Left(strDescriptionASCII, 2 * (LenDescription - 1))
+            strDescriptionASCII = Strings.Left(strDescriptionASCII, 2 * LenDescription)
         Else  ' pad
             Dim intnoOfPadZeros As Integer = LenDescription - intLenDescriptionActulaChars
             For intnextNo As Integer = 1 To intnoOfPadZeros

@@ -74,6 +74,14 @@ Public Class MainWindowTests
                    Assert.True(F.cbxDevInfA08.Checked And F.cbxDevInfB08.Checked)
                    Assert.False(F.cbxDevInfA09.Checked)
                End Sub)
+        ' A record with full-length texts, a hex vendor ID and single flags survives Decompose and Compose.
+        Dim ascii As Func(Of String, String) = Function(s) String.Concat(s.Select(Function(c) Hex(AscW(c))))
+        Dim full As String = "000000001233333300000000" & ascii("VENDOR ONE LONG") & "00" & ascii("MODEL FIFTEEN 1") & "00" & "1A01" &
+            New String("0"c, 28) & ascii("A description of 31 characters.") & "00"
+        UI.Run(Sub() F.txtDeviceInfoString.Text = full)
+        UI.Click(F.cmdDeComposeDeviceInfoString)
+        Assert.Null(UI.Answer(Sub() UI.Click(F.cmdComposeDeviceInfoString), DialogResult.OK))
+        UI.Run(Sub() Assert.Equal(full, F.txtDeviceInfoString.Text))
         For i As Integer = 0 To UI.Run(Function() F.cmbDevInfDevice2Set.Items.Count) - 1
             Dim index As Integer = i
             Assert.Null(UI.Answer(Sub() F.cmbDevInfDevice2Set.SelectedIndex = index, DialogResult.OK))

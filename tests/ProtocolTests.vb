@@ -52,7 +52,11 @@ Public Class ProtocolTests
                            UARTDriver.EnableUART(False)
                            UARTDriver = Nothing
                            strComPortName = ""
+                           UI.Form.cmbMainComPort.Text = "/dev/ttyUSB-COM9"
                        End Sub)
+                ' Connect with no reply at all fails and closes the port again.
+                Assert.Equal("No valid device has been detected on this serial port.", UI.Answer(Sub() UI.Click(UI.Form.cmdMainConnect), DialogResult.OK))
+                Assert.False(UI.Run(Function() booCommAdapterClassIsOpen))
             End Using
         Finally
             socat.Kill()
