@@ -117,6 +117,7 @@ Partial Public Class MainForm
 
             Case Else
                 Call AppErrMSG("Internal Error")
+                Exit Sub
         End Select
 
         ' PointMOD selects each section before ApplyTx runs. ApplyTx skips GoToSelectedModulator
@@ -177,6 +178,11 @@ ApplyError:
         'check if values are filled
         If cmbHDMOD1TxChannel.Text = "" Or cmbHDMOD1Mode.Text = "" Or cmbHDMOD1Modulation.Text = "" Or cmbHDMOD1GuardInterval.Text = "" Or cmbHDMOD1CodeRate.Text = "" Or cmbHDMOD1Bandwidth.Text = "" Or cmbHDMOD1MODGain.Text = "" Then
             Call AppErrMSG("Please fill all parameters.")
+            Exit Sub
+        End If
+        ' The gain box can be typed into, and only a number can be applied.
+        If Not IsNumeric(cmbHDMOD1MODGain.Text) Then
+            Call UserErrMSG("Invalid Entry")
             Exit Sub
         End If
 
@@ -513,6 +519,7 @@ ApplyDevInfoError:
 ' Both failures share one exit. Neither case writes to the note board.
 ApplySerialNoError:
 
+        booGlobalError = True
         MSG(strFailed, "", Color.Coral, False)
     End Sub
 
@@ -546,18 +553,21 @@ ApplySerialNoError:
         End If
         ' A table must be chosen before anything is written to the device.
         Call cmdHDMOD1_Upload_Table_Click(sender, e)
+        If booGlobalError Then Exit Sub
 
         'Compose and Apply All SYS Settings
         Call cmdComposeAndApplyAll_Click(sender, e)
+        If booGlobalError Then Exit Sub
 
 
         'Rest Factory
         Call cmdHDMOD1_FactorySettings_Click(sender, e)
+        If booGlobalError Then Exit Sub
 
         'Write Serial Number
         HDMOD.SYSSettings.SerialNumber = txtHDMOD1SerialNo.Text
-        ' Only a serial number failure reaches the label below. The earlier steps report through
-        ' their own messages.
+        ' Only a serial number failure reaches the label below. The earlier steps set
+        ' booGlobalError and report through their own messages, and the sequence stops there.
         If Not HDMOD.ApplySerialNumber Then GoTo ApplySerialNoError
 
         Call cmdMainDisconnect_Click(sender, e)

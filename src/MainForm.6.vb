@@ -201,7 +201,7 @@ RebootUpdateFailed:
         If Not sender.Equals(cmdCompleteDevice) Then
             'Apply warning message...
             intDialogResult = MsgBox("Are you sure you want default parameters to be uploaded to the device?" & vbNewLine &
-                                     "All existing parameters will be overwritten!", MsgBoxStyle.Critical + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Warning")
+                                     "All existing parameters will be overwritten!", MsgBoxStyle.Critical + MsgBoxStyle.OkCancel, "Warning")
             'Abort actions?
             If intDialogResult = MsgBoxResult.Cancel Then Exit Sub
         End If
@@ -214,6 +214,7 @@ RebootUpdateFailed:
         Exit Sub
 
 FactorySettingsFailed:
+        booGlobalError = True
         MSG(strFailed, , Color.Coral, False)
     End Sub
 

@@ -21,6 +21,8 @@ Partial Public Class MainForm
         End If
 
         MSG(strWait, "Writing a MOD Register.", Color.Coral, True)
+        ' A box or step that is not a number ends in the failure status.
+        On Error GoTo Read_ErrTag
 
         Dim cmdDC_Button As Button = sender
 
@@ -327,6 +329,8 @@ ErrTag:
             End If
 
         End While
+        ' A table that ends before its 72nd line lacks the end marker.
+        If intLineCntr < 72 Then GoTo TableFly
 
         objFile.Close()
 
@@ -354,6 +358,7 @@ ErrTag2:
         If Not strTableError = "" Then MsgBox(strTableError)
 
 ErrTag:
+        booGlobalError = True
         MSG(strFailed, "", Color.Coral, False)
 
     End Sub

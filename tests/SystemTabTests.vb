@@ -91,7 +91,13 @@ Public Class SystemTabTests
         UI.Run(Sub() F.cmbHDMOD1Mode.SelectedIndex = -1)
         Dim before As Integer = UI.Log().Length
         Assert.Equal("Please fill all parameters.", UI.Answer(Sub() UI.Click(F.cmdHDMOD1_ApplyTx), DialogResult.OK))
+        UI.Run(Sub()
+                   F.cmbHDMOD1Mode.Text = "2k"
+                   F.cmbHDMOD1MODGain.Text = "abc"
+               End Sub)
+        Assert.Equal("Invalid Entry", UI.Answer(Sub() UI.Click(F.cmdHDMOD1_ApplyTx), DialogResult.OK))
         Assert.DoesNotContain("Command sent", UI.Log().Substring(before))
+        UI.Run(Sub() F.cmbHDMOD1MODGain.Text = "0")
     End Sub
 
     <Fact>

@@ -99,6 +99,11 @@ Public Class TesterTests
             UI.Click(mode)
             UI.Run(Sub() Assert.Equal("Done", F.lblMainMSG.Text))
         Next
+        UI.Run(Sub() F.txtHDMOD1_DC_Q.Text = "")
+        Dim before As Integer = UI.Log().Length
+        UI.Click(F.cmdHDMOD1_DC_Q_Apply)
+        UI.Run(Sub() Assert.Equal("Failed", F.lblMainMSG.Text))
+        Assert.DoesNotContain("Command sent", UI.Log().Substring(before))
     End Sub
 
     <Fact>
@@ -191,15 +196,19 @@ Public Class TesterTests
         UI.Run(Sub() Assert.Equal(path, F.txtCPUHexFilePath.Text))
     End Sub
 
+    ''' <summary>A malformed table, and a short one that Complete Device then does not go on past.</summary>
     <Fact>
-    Public Sub OtherTableThatIsMalformedIsReportedAndNotSent()
+    Public Sub OtherTableThatIsMalformedOrShortIsReportedAndNotSent()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "modconfig-table.txt")
-        IO.File.WriteAllText(path, "Table Ver: 009 000 000" & vbLf & "001   0000  00x0  0000" & vbLf)
         UI.Run(Sub() F.cmbHDMOD1_Upload_Table.Text = "Table Other")
-        Dim before As Integer = UI.Log().Length
-        Dim boxes As String = UI.Answer(Sub() UI.Click(F.cmdHDMOD1_Upload_Table), DialogResult.OK, path)
-        Assert.EndsWith(vbLf & "Table Error in line 2: 001   0000  00x0  0000", boxes)
-        UI.Run(Sub() Assert.Equal("Failed", F.lblMainMSG.Text))
-        Assert.DoesNotContain("Command sent", UI.Log().Substring(before))
+        For Each c In {({"001   0000  00x0  0000", F.cmdHDMOD1_Upload_Table}), ({"001   0000  0000  0000", F.cmdCompleteDevice})}
+            IO.File.WriteAllText(path, "Table Ver: 009 000 000" & vbLf & c(0) & vbLf)
+            Dim before As Integer = UI.Log().Length
+            Dim boxes As String = UI.Answer(Sub() UI.Click(c(1)), DialogResult.OK, path)
+            Assert.EndsWith("Table Error in line 2: " & c(0), boxes)
+            UI.Run(Sub() Assert.Equal("Failed", F.lblMainMSG.Text))
+            Assert.DoesNotContain("Command sent", UI.Log().Substring(before))
+            Assert.True(UI.Run(Function() booCommAdapterClassIsOpen))
+        Next
     End Sub
 End Class
