@@ -143,9 +143,9 @@ Module AuxModule
         If StringLen = 0 Then Exit Function
         For intIntegerLenght = 1 To StringLen
             tmpIA = Mid(strData, intIntegerLenght, 1)
-            ' In the exact modes "Int" and "Dec", the first character of the allowed set (the
-            ' sign) is only accepted in the first position.
-            If InStr(1, NumStr, tmpIA) = 0 Or ((strModeN = "Int" Or strModeN = "Dec") And (InStr(1, NumStr, tmpIA) = 1 And intIntegerLenght > 1)) Then
+            ' In the exact modes "Int" and "Dec", a sign ("+" or "-") is only accepted in the
+            ' first position.
+            If InStr(1, NumStr, tmpIA) = 0 Or ((strModeN = "Int" Or strModeN = "Dec") And (InStr(1, "+-", tmpIA) > 0 And intIntegerLenght > 1)) Then
                 CheckNumericString = False
                 If MsgEN Then UserErrMSG("Invalid Entry")
                 Exit Function
@@ -182,7 +182,8 @@ Module AuxModule
                     CheckNumericControl = False
                     Exit Function
                 Else
-                    NumStr = "-01234567890"
+                    ' In "Dec" a decimal point is allowed when the whole text is a number.
+                    NumStr = "-01234567890" & IIf(strModeN = "Dec" And IsNumeric(NC.Text), ".", "")
                 End If
             Case "IntNoSign"
                 NumStr = "0123456789"
@@ -359,7 +360,7 @@ Module AuxModule
         ' code. Only printable codes &H20 to &H7E are kept, and all others are dropped.
         For i = 1 To StrLen Step intIncrement
             AN = Mid(strASCII, i, 2)
-            If CInt("&H" & AN) >= &H20 And CInt("&H" & AN) <= &H7E Then
+            If CInt(strHexMark & AN) >= &H20 And CInt(strHexMark & AN) <= &H7E Then
                 ChangeASCII2String = ChangeASCII2String & Chr(CInt(strHexMark & AN))
             End If
         Next
@@ -378,6 +379,7 @@ Module AuxModule
         strRecord = My.Computer.FileSystem.OpenTextFileReader(strCalibreFileName)
         ' False means the output file is overwritten, not appended.
         strNewRecord = My.Computer.FileSystem.OpenTextFileWriter(strDVGUIFileName, False)
+        Try
         Do Until strRecord.EndOfStream
             strFrame = strRecord.ReadLine
             Len_Frame = Len(strFrame)
@@ -394,16 +396,19 @@ Module AuxModule
                 Next
                 strNewLine = strNewLine & "S"
                 strReverseData = "&H" & Left(strNewLine, 2)
-                ' The first byte is halved, so "A0" becomes "50".
-                strReverseData = Hex(CInt(strReverseData) / 2)
+                ' The first byte is halved to two digits, so "A0" becomes "50" and "11" becomes "08".
+                strReverseData = Right("0" & Hex(CInt(strReverseData) \ 2), 2)
                 strNewLine = Mid(strNewLine, 3)
                 strNewLine = strReverseData & strNewLine
                 strNewRecord.WriteLine(strNewLine)
             End If
         Loop
+        Finally
         strRecord.Close()
         strNewRecord.Close()
+        End Try
         MsgBox("Change Format Completed")
+        ChangeFileFormat = True
     End Function
     Public Function TwoComplByteToDec(ByVal strTwoComplByte As String) As Integer
         Dim Data As Byte

@@ -21,6 +21,11 @@ Public Class DVBLOCKClass
         ' If intTransactionRetries is below 1 the loop never runs, and the function returns False
         ' without any delay.
         For intT = 1 To DCP.intTransactionRetries
+            ' Every retry after the first waits the transaction retry delay.
+            If intT > 1 Then
+                ReportLine("Inserting Transaction Retry Delay = " & DCP.lonTransactionRetryDelay & "msec")
+                InsertDelay(DCP.lonTransactionRetryDelay)
+            End If
             If DCP.strTransactionType = "W" Or DCP.strTransactionType = "WR" Then
                 If Not DeviceWrite(shexCMD, shexDataOut) Then
                     rc = False

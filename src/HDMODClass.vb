@@ -756,6 +756,7 @@ L_ErrHandler:
                 shex2Replace = "01"
             Case Else
                 TSSettings.Details = "Unknown LCN status"
+                Exit Function
         End Select
         strRequest = ReplaceBytesInshexString(strRequest, shex2Replace, 41)
 
@@ -772,7 +773,8 @@ L_ErrHandler:
             Case "New Zealand"
                 shex2Replace = "00000027"
             Case Else
-                TSSettings.Details = "Unknown LCN Provider " & shex2Replace
+                TSSettings.Details = "Unknown LCN Provider " & TSSettings2Apply.LCNProvider
+                Exit Function
         End Select
         ' The provider code is four bytes at offset 118. Each name maps to a fixed code, and
         ' GetTSSettings maps the same codes back, so both tables must change together.
@@ -1016,7 +1018,7 @@ L_ErrHandler:
         intVal = Int("&H" & Mid(strResponse, 3, 2))
         Select Case intVal
             Case 0
-                MediaSettings.Source = "Auto"
+                MediaSettings.Source = "AUTO"
             Case 1
                 MediaSettings.Source = "HDMI"
             Case 2
@@ -1068,7 +1070,7 @@ L_ErrHandler:
             Case 2
                 MediaSettings.AudioMode = "MPEG2"
             Case Else
-                MediaSettings.HDCP_EN = 0
+                MediaSettings.AudioMode = "Invalid"
                 MsgBox("Not a valid Audio Mode returned")
         End Select
 
@@ -1507,8 +1509,8 @@ L_ErrHandler:
             Case 3
                 TxSettings.GuardInterval = "1/4"
             Case Else
-                TxSettings.CodeRate = "Invalid"
-                strMessages = ("Please Note!" & vbNewLine & "An invalid Code Rate has been aquired from the device.")
+                TxSettings.GuardInterval = "Invalid"
+                strMessages = ("Please Note!" & vbNewLine & "An invalid Guard Interval has been aquired from the device.")
         End Select
         'Mute
         TxSettings.NoRF = Int("&H" & Mid(strResponse, 47, 2))

@@ -117,7 +117,8 @@ xError:
             Case ""
 
                 Array.Clear(BytArr, 0, BytArr.Length) ' Initialize pin Array
-                lngLenLoop = UART.BytesToRead()
+                ' At most one array's worth is read; the rest waits for the next call.
+                lngLenLoop = Math.Min(UART.BytesToRead(), BytArr.Length)
                 If lngLenLoop > 0 Then UART.Read(BytArr, 0, lngLenLoop)
 
 
