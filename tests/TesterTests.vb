@@ -201,11 +201,11 @@ Public Class TesterTests
     Public Sub OtherTableThatIsMalformedOrShortIsReportedAndNotSent()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "modconfig-table.txt")
         UI.Run(Sub() F.cmbHDMOD1_Upload_Table.Text = "Table Other")
-        For Each c In {({"001   0000  00x0  0000", F.cmdHDMOD1_Upload_Table}), ({"001   0000  0000  0000", F.cmdCompleteDevice})}
+        For Each c In {({"001   0000  00x0  0000", F.cmdHDMOD1_Upload_Table, vbLf}), ({"001   0000  0000  0000", F.cmdCompleteDevice, ""})}
             IO.File.WriteAllText(path, "Table Ver: 009 000 000" & vbLf & c(0) & vbLf)
             Dim before As Integer = UI.Log().Length
             Dim boxes As String = UI.Answer(Sub() UI.Click(c(1)), DialogResult.OK, path)
-            Assert.EndsWith("Table Error in line 2: " & c(0), boxes)
+            Assert.EndsWith(c(2) & "Table Error in line 2: " & c(0), boxes)
             UI.Run(Sub() Assert.Equal("Failed", F.lblMainMSG.Text))
             Assert.DoesNotContain("Command sent", UI.Log().Substring(before))
             Assert.True(UI.Run(Function() booCommAdapterClassIsOpen))
