@@ -550,8 +550,7 @@ Module AuxModule
         ' and False is returned.
         CheckAdapter = booCommAdapterClassIsOpen And booCommAdapterIsConfigured
         If Not CheckAdapter Then
-            Dim ET = "Please enter communication port first."
-            AppErrMSG(ET)
+            AppErrMSG("Please enter communication port first.")
         End If
     End Function
     Public Function ChangeIPtoHex(ByVal strIPAddress) As String
@@ -573,8 +572,7 @@ Module AuxModule
                 ' message, so 300 gives "2C".
                 strIPAdHex &= FormatRegister(Hex(Int(tmpSL)), "Hex", 1)
             Else
-                Dim AET = "Invalid IP Address format " & strIPAddress
-                AppErrMSG(AET)
+                AppErrMSG("Invalid IP Address format " & strIPAddress)
                 Exit Function
             End If
         Next

@@ -445,7 +445,7 @@ L_ErrHandler:
         SYSSettings.ENCModel = ChangeASCII2String(Mid(strResponse, 37, 16), -1)
 
         'Encoder Current Status
-        Select Case CInt(Int("&H" & Mid(strResponse, 19, 2)))
+        Select Case CInt("&H" & Mid(strResponse, 19, 2))
             ' Byte 9 holds the encoder state. Any code other than 0, 1, 2 or 9 shows "Unknown
             ' Status".
             Case 0
@@ -520,7 +520,7 @@ L_ErrHandler:
         Dim DeviceParam As DeviceCommParams
 
         'GET DATA FROM FORM
-        Dim strDeviceInfoString As String = (MainForm.txtDeviceInfoString.Text)
+        Dim strDeviceInfoString As String = MainForm.txtDeviceInfoString.Text
 
         ' The info block must be exactly 92 bytes, 184 hex characters. That is the size
         ' GetDeviceInfo reads back. Command 96 with data writes the block; GetDeviceInfo sends it
@@ -548,7 +548,7 @@ L_ErrHandler:
     Function GetDeviceInfo() As Boolean
         Dim strCommand As String = "96"
         Dim intResponseLen As Integer = 92
-        Dim strRequest As Object = ""       'Require commands string to the device
+        Dim strRequest As String = ""       'Require commands string to the device
         Dim strResponse As String = ""      'Response from device to be returned
         Dim DeviceParam As DeviceCommParams
 
@@ -905,7 +905,7 @@ L_ErrHandler:
         'LCN Code
         TSSettings.LCN = Int("&H" & Mid(strResponse, 85, 4))
         'LCN Enabled
-        Select Case CInt(Int("&H" & Mid(strResponse, 83, 2)))
+        Select Case CInt("&H" & Mid(strResponse, 83, 2))
             Case 0
                 TSSettings.LCNEN = "Disable"
             Case 1
@@ -1870,7 +1870,7 @@ L_ErrHandler:
     ''' "11" at offset 1 gives "AA11CCDD". Every Apply routine uses this to patch single fields
     ''' inside a block it has just read from the device.
     ''' </summary>
-    Private Function ReplaceBytesInshexString(shexData As String, shexBytes As String, intWeight As String) As String
+    Private Function ReplaceBytesInshexString(shexData As String, shexBytes As String, intWeight As Integer) As String
         'Replace bytes in a hex string at the given byte offset
         Dim intBytesData As Integer       'Number of bytes Shex Data
         Dim intbyte2Replace As Integer   'Number of bytes Shex Bytes 

@@ -23,9 +23,9 @@ Partial Public Class MainForm
         ' The status is compared as text. Anything other than "0" or "1" is shown as an error with
         ' its raw value.
         Select Case HDMOD.IRPowerSettings.IRPowerStatus
-            Case CStr(0)
+            Case "0"
                 cmbHDMOD1IRPower.Text = "9V OFF"
-            Case CStr(1)
+            Case "1"
                 cmbHDMOD1IRPower.Text = "9V ON"
             Case Else
                 cmbHDMOD1IRPower.Text = "Error:  " & HDMOD.IRPowerSettings.IRPowerStatus
@@ -44,13 +44,13 @@ GetIRPowerFailed:
         MSG(strWait, "Applying IR Power Settings", Color.Coral, True)
         Select Case cmbHDMOD1IRPower.Text
             Case "9V OFF"
-                HDMOD.IRPowerSettings2Apply.IRPowerStatus = CStr(0)
+                HDMOD.IRPowerSettings2Apply.IRPowerStatus = "0"
             Case "9V ON"
-                HDMOD.IRPowerSettings2Apply.IRPowerStatus = CStr(1)
+                HDMOD.IRPowerSettings2Apply.IRPowerStatus = "1"
             ' Unrecognised text in the combo is reset to "9V OFF", and 0 is applied.
             Case Else
                 cmbHDMOD1IRPower.Text = "9V OFF"
-                HDMOD.IRPowerSettings2Apply.IRPowerStatus = CStr(0)
+                HDMOD.IRPowerSettings2Apply.IRPowerStatus = "0"
         End Select
 
         If Not HDMOD.ApplyIRPowerSettings() Then GoTo ApplyIRPowerFailed
@@ -298,7 +298,6 @@ ModRegReadFailed:
     End Sub
 
     Private Sub cmdHDMOD1MODRegWrite_Click(sender As Object, e As EventArgs) Handles cmdHDMOD1MODRegWrite.Click
-        Dim strResponse As String = ""
         If Not CheckAdapter() Then Exit Sub
         MSG(strWait, "Writing a MOD Register.", Color.Coral, True)
 
@@ -312,11 +311,10 @@ ModRegWriteFailed:
     End Sub
 
     Private Sub cmdHDMOD1MODTest_Click(sender As Object, e As EventArgs) Handles cmdHDMOD1MODTest.Click
-        Dim strResponse As String = ""
         If Not CheckAdapter() Then Exit Sub
         MSG(strWait, "Testing MOD.", Color.Coral, True)
 
-        If Not HDMOD.TestMOD(CLng("3000")) Then GoTo ModTestFailed
+        If Not HDMOD.TestMOD(3000) Then GoTo ModTestFailed
 
         MSG(strDone, , Color.YellowGreen, True)
         Exit Sub
@@ -366,7 +364,7 @@ ModTestFailed:
         If Not HDMOD.ReadModRegister(cmbHDMOD1MODRegGroup.Text, strRegister, 2, strRegisterVal) Then GoTo ReadCxFailed
         ' The register value comes back as hexadecimal text, so "&H" is prefixed before converting
         ' it to a number.
-        intDC_I = CInt(Int("&H" & strRegisterVal))
+        intDC_I = CInt("&H" & strRegisterVal)
         ' Values at or above intHighLim are negative in two's complement over twice intHighLim.
         ' With &H100 the range is -256 to 255, so &H1FF (511) becomes 511 - 512 = -1. With &H400
         ' the range is -1024 to 1023, so &H7FF (2047) becomes -1.

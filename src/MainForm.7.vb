@@ -13,7 +13,6 @@ Partial Public Class MainForm
         Dim strModReg As String
         Dim strRegValue As String
         Dim intFullScale As Integer
-        Dim strDummy As String = ""
 
         'First Check that there is at least one adapter connected.
         If Not CheckAdapter() Then
@@ -33,39 +32,38 @@ Partial Public Class MainForm
                 strModReg = "0F763"
                 intFullScale = 256
                 ' Int floors the entered number, so 2.7 becomes 2 and -2.5 becomes -3.
-                intVal = CType(Int(txtHDMOD1_DC_I.Text), Integer)
+                intVal = Int(txtHDMOD1_DC_I.Text)
 
             Case "cmdHDMOD1_DC_Q_Apply",
                      "cmdHDMOD1_DC_Q_Up",
                      "cmdHDMOD1_DC_Q_Down"
                 strModReg = "0F765"
                 intFullScale = 256
-                intVal = CType(Int(txtHDMOD1_DC_Q.Text), Integer)
+                intVal = Int(txtHDMOD1_DC_Q.Text)
 
             Case "cmdHDMOD1_C1_Apply",
                      "cmdHDMOD1_C1_Up",
                      "cmdHDMOD1_C1_Down"
                 strModReg = "0F752"
                 intFullScale = 1024
-                intVal = CType(Int(txtHDMOD1_C1.Text), Integer)
+                intVal = Int(txtHDMOD1_C1.Text)
 
             Case "cmdHDMOD1_C2_Apply",
                      "cmdHDMOD1_C2_Up",
                      "cmdHDMOD1_C2_Down"
                 strModReg = "0F754"
                 intFullScale = 1024
-                intVal = CType(Int(txtHDMOD1_C2.Text), Integer)
+                intVal = Int(txtHDMOD1_C2.Text)
 
             Case "cmdHDMOD1_C3_Apply",
                      "cmdHDMOD1_C3_Up",
                      "cmdHDMOD1_C3_Down"
                 strModReg = "0F756"
                 intFullScale = 1024
-                intVal = CType(Int(txtHDMOD1_C3.Text), Integer)
+                intVal = Int(txtHDMOD1_C3.Text)
 
             Case Else
-                Dim strMsg As String = "Unknown sender in DC calibration"
-                AppErrMSG(strMsg)
+                AppErrMSG("Unknown sender in DC calibration")
                 Exit Sub
         End Select
 
@@ -164,8 +162,7 @@ Read_ErrTag:
             Case "cmdHDMOD1_COFDMMode"
                 strRegValue = "0000"
             Case Else
-                Dim strMsg As String = "Unknown Mod Mode"
-                AppErrMSG(strMsg)
+                AppErrMSG("Unknown Mod Mode")
                 Exit Sub
         End Select
 
@@ -431,9 +428,8 @@ Read_ErrTag:
         MSG(strWait, "Selecting Channel " & intChannel, Color.Coral, True)
 
         If intChannel < 0 Or intChannel > HDMOD.DeviceInfo.intSections Then
-            Dim strMsg As String = "Channel " & intChannel & " is not supported."
             ' After the error message, control falls through to the failure status.
-            AppErrMSG(strMsg)
+            AppErrMSG("Channel " & intChannel & " is not supported.")
         Else
             ' Channel 0 is selected first on every change, before the requested channel.
             If Not HDMOD.PointMOD(0) Then GoTo ErrTag
@@ -471,8 +467,7 @@ ErrTag:
         ElseIf sender.Equals(cmdResetENC) Then
             int_Sel = 2
         Else
-            Dim strMsg As String = "Internal Error"
-            AppErrMSG(strMsg)
+            AppErrMSG("Internal Error")
             GoTo ErrTag
         End If
 
@@ -569,8 +564,7 @@ ErrTag:
                 Case 1
                     indENCActivity.BackColor = Color.Red
                 Case Else
-                    Dim strMsg As String = "Unknown ENC Activity: " & intActivity
-                    AppErrMSG(strMsg)
+                    AppErrMSG("Unknown ENC Activity: " & intActivity)
                     GoTo ErrTag
             End Select
         End If

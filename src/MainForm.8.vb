@@ -268,7 +268,7 @@ L1:
         ' composing the Device Info Data Structure String;
 
         For intBitNo = 1 To 16
-            strBitNo = CType(IIf(intBitNo < 10, "0" & intBitNo.ToString, intBitNo.ToString), String)
+            strBitNo = IIf(intBitNo < 10, "0" & intBitNo.ToString, intBitNo.ToString)
             CurrentCMBHWVersion = TabCtrl.TabPages("tabConfig").Controls("cmbDevInfV" & strBitNo)
             CurrentCBXHWEnabled = TabCtrl.TabPages("tabConfig").Controls("cbxDevInfA" & strBitNo)
             CurrentCBXHWPresent = TabCtrl.TabPages("tabConfig").Controls("cbxDevInfB" & strBitNo)
@@ -276,8 +276,8 @@ L1:
             ' gives a nibble of 16 or more, Hex returns two characters, and the length check at
             ' the end rejects the record.
             intHWVersion = CType(CurrentCMBHWVersion.Text, Integer)
-            intHWEnabled = CType(IIf(CurrentCBXHWEnabled.CheckState = CheckState.Checked, 1, 0), Integer)
-            intHWPresent = CType(IIf(CurrentCBXHWPresent.CheckState = CheckState.Checked, 1, 0), Integer)
+            intHWEnabled = IIf(CurrentCBXHWEnabled.CheckState = CheckState.Checked, 1, 0)
+            intHWPresent = IIf(CurrentCBXHWPresent.CheckState = CheckState.Checked, 1, 0)
             ' Nibble layout: bit 0 enabled, bit 1 present, bits 2-3 version, as
             ' AnalyzeHWConfigurationNibble reads it. Example: version 2, enabled and present gives
             ' 1 + 2 + 8 = 11, written as "B".
@@ -287,10 +287,10 @@ L1:
         Next
 
         ' Vendor
-        Dim LenVendor As Object = 15
+        Dim LenVendor As Integer = 15
         Dim strVendorFromGUI As String = txtDevInfVendor.Text
         Dim strVendorASCII As String = ChangeStringToASCII(strVendorFromGUI, -1)
-        Dim intLenVendorActulaChars As Integer = CType(Len(strVendorASCII) / 2, Integer)
+        Dim intLenVendorActulaChars As Integer = Len(strVendorASCII) / 2
 
         If intLenVendorActulaChars >= LenVendor Then  ' trim...
             strVendorASCII = Strings.Left(strVendorASCII, 2 * LenVendor)
@@ -306,10 +306,10 @@ L1:
         strDevInfo = strDevInfo + strVendorASCII + "00"
 
         ' Model
-        Dim LenModel As Object = 15
+        Dim LenModel As Integer = 15
         Dim strModelFromGUI As String = txtDevInfModel.Text
         Dim strModelASCII As String = ChangeStringToASCII(strModelFromGUI, -1)
-        Dim intLenModelActulaChars As Integer = CType(Len(strModelASCII) / 2, Integer)
+        Dim intLenModelActulaChars As Integer = Len(strModelASCII) / 2
 
         If intLenModelActulaChars >= LenModel Then  ' trim...
             strModelASCII = Strings.Left(strModelASCII, 2 * LenModel)
@@ -336,10 +336,10 @@ L1:
         Next
 
         ' Description
-        Dim LenDescription As Object = 31
+        Dim LenDescription As Integer = 31
         Dim strDescriptionFromGUI As String = txtDevInfDescription.Text
         Dim strDescriptionASCII As String = ChangeStringToASCII(strDescriptionFromGUI, -1)
-        Dim intLenDescriptionActulaChars As Integer = CType(Len(strDescriptionASCII) / 2, Integer)
+        Dim intLenDescriptionActulaChars As Integer = Len(strDescriptionASCII) / 2
 
         If intLenDescriptionActulaChars >= LenDescription Then  ' trim...
             strDescriptionASCII = Strings.Left(strDescriptionASCII, 2 * LenDescription)
@@ -364,7 +364,7 @@ L1:
 
     Private Sub AdaptGUIControlAccordingtoDeviceInfo()
 
-        Dim i As Object
+        Dim i As Integer
 
         ' source selection
         cmbHDMOD1Source.Items.Clear()
@@ -552,14 +552,14 @@ L1:
             ' These flags are read back from the checkboxes that AnalyzeHWConfigurationNibble just
             ' set, so they must stay after the nibble calls. Checked counts as 1, so the sum is 2
             ' only when both boxes are checked, that is when nibble bits 0 and 1 are both 1.
-            .booHasHDMISplitter = CType(IIf((cbxDevInfA01.CheckState + cbxDevInfB01.CheckState = 2), True, False), Boolean)
-            .booHasEEPROM = CType(IIf((cbxDevInfA02.CheckState + cbxDevInfB02.CheckState = 2), True, False), Boolean)
-            .booHasAnalogInput = CType(IIf((cbxDevInfA03.CheckState + cbxDevInfB03.CheckState = 2), True, False), Boolean)
-            .booHasModulator = CType(IIf((cbxDevInfA04.CheckState + cbxDevInfB04.CheckState = 2), True, False), Boolean)
-            .booHasRFAttenuator = CType(IIf((cbxDevInfA05.CheckState + cbxDevInfB05.CheckState = 2), True, False), Boolean)
-            .booHasRFLoopThrough = CType(IIf((cbxDevInfA06.CheckState + cbxDevInfB06.CheckState = 2), True, False), Boolean)
-            .booHasIRTx = CType(IIf((cbxDevInfA07.CheckState + cbxDevInfB07.CheckState = 2), True, False), Boolean)
-            .booHasIRPower = CType(IIf((cbxDevInfA08.CheckState + cbxDevInfB08.CheckState = 2), True, False), Boolean)
+            .booHasHDMISplitter = (cbxDevInfA01.CheckState + cbxDevInfB01.CheckState = 2)
+            .booHasEEPROM = (cbxDevInfA02.CheckState + cbxDevInfB02.CheckState = 2)
+            .booHasAnalogInput = (cbxDevInfA03.CheckState + cbxDevInfB03.CheckState = 2)
+            .booHasModulator = (cbxDevInfA04.CheckState + cbxDevInfB04.CheckState = 2)
+            .booHasRFAttenuator = (cbxDevInfA05.CheckState + cbxDevInfB05.CheckState = 2)
+            .booHasRFLoopThrough = (cbxDevInfA06.CheckState + cbxDevInfB06.CheckState = 2)
+            .booHasIRTx = (cbxDevInfA07.CheckState + cbxDevInfB07.CheckState = 2)
+            .booHasIRPower = (cbxDevInfA08.CheckState + cbxDevInfB08.CheckState = 2)
 
         End With
 
