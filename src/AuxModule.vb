@@ -32,7 +32,7 @@ Module AuxModule
         TDFlag = False
         AddHandler TD.Tick, AddressOf DelayEvent
     End Sub
-    Private Sub DelayEvent(ByVal myObject As Object, ByVal myEventArgs As System.EventArgs) '# Used in the block following
+    Private Sub DelayEvent(ByVal myObject As Object, ByVal myEventArgs As System.EventArgs)
         ' One-shot: the timer stops on its first tick and only raises the flag.
         TD.Enabled = False
         TDFlag = True

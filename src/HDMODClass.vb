@@ -45,7 +45,7 @@ Public Class HDMODClass
     Public IRPowerSettings2Apply As IRPowerSettings_Struct
     Public SYSSettings As SYSSettings_Struct
     Public SYSSettings2Apply As SYSSettings_Struct
-    Public CalibrSetings As Calibration_Struct
+    Public CalibrSettings As Calibration_Struct
     Public DeviceInfo As Device_Info_Struct
 
     ' *************************************************************************************
@@ -428,18 +428,18 @@ L_ErrHandler:
         'Return Values
         Dim ENCFwNumber As String
         Dim intVendorID As String
-        Dim VenENCFWVerdorInfo As String
+        Dim ENCFWVersion As String
         ' Byte 5 holds two version digits, one per hex nibble. Byte 6 is parsed as decimal digits,
         ' not hex. Example: bytes "2312" give FWVer1 "2.3.12".
         ENCFwNumber = Int("&H" & Mid(strResponse, 11, 1))
         intVendorID = Int("&H" & Mid(strResponse, 12, 1))
-        VenENCFWVerdorInfo = Int(Mid(strResponse, 13, 2))
+        ENCFWVersion = Int(Mid(strResponse, 13, 2))
 
-        SYSSettings.FWVer1 = ENCFwNumber & "." & intVendorID & "." & VenENCFWVerdorInfo
+        SYSSettings.FWVer1 = ENCFwNumber & "." & intVendorID & "." & ENCFWVersion
         ' FWVer2 copies bytes 26 and 27 as raw hex text. Example: "01" and "05" give "01.05".
         SYSSettings.FWVer2 = Mid(strResponse, 53, 2) & "." & Mid(strResponse, 55, 2)
         SYSSettings.VendorID_fromENC = intVendorID
-        SYSSettings.ENCFWVer = VenENCFWVerdorInfo
+        SYSSettings.ENCFWVer = ENCFWVersion
         ' The sixteen hex characters from position 37 are the eight bytes at offsets 18–25,
         ' decoded as text.
         SYSSettings.ENCModel = ChangeASCII2String(Mid(strResponse, 37, 16), -1)
@@ -1874,8 +1874,8 @@ L_ErrHandler:
         'Replace bytes in a hex string at the given byte offset
         Dim intBytesData As Integer       'Number of bytes Shex Data
         Dim intbyte2Replace As Integer   'Number of bytes Shex Bytes 
-        Dim shex1st2ndHaf As String
-        Dim shex2ndHaf As String
+        Dim shexLeftPart As String
+        Dim shexRightPart As String
 
         intBytesData = Len(shexData)
         intbyte2Replace = Len(shexBytes)
@@ -1887,9 +1887,9 @@ L_ErrHandler:
             AppErrMSG("Replace Bytes in String Error")
             Exit Function
         Else
-            shex1st2ndHaf = Left(shexData, 2 * intWeight)
-            shex2ndHaf = Right(shexData, intBytesData - intbyte2Replace - 2 * intWeight)
-            ReplaceBytesInshexString = shex1st2ndHaf & shexBytes & shex2ndHaf
+            shexLeftPart = Left(shexData, 2 * intWeight)
+            shexRightPart = Right(shexData, intBytesData - intbyte2Replace - 2 * intWeight)
+            ReplaceBytesInshexString = shexLeftPart & shexBytes & shexRightPart
             Exit Function
         End If
     End Function
@@ -1899,7 +1899,7 @@ L_ErrHandler:
     ''' status code and must be 00. With False only the length is checked, which suits replies whose
     ''' payload starts at the first byte.
     ''' </summary>
-    Private Function CheckResponse(intResponseByteLen As Integer, strResponse As String, intCheckErrorFlagMethode As Boolean) As Boolean
+    Private Function CheckResponse(intResponseByteLen As Integer, strResponse As String, booCheckStatusByte As Boolean) As Boolean
         'CHECK THAT DEVICE RESPONSE IS THE EXPECTED SIZE AND STATUS INDICATES SUCCESS
 
         Const OK As Boolean = True
@@ -1913,7 +1913,7 @@ L_ErrHandler:
             Exit Function
         End If
 
-        Select Case intCheckErrorFlagMethode
+        Select Case booCheckStatusByte
             Case False
                 intReturnCode = 0
             Case OK

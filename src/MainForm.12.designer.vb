@@ -3,7 +3,7 @@ Partial Class MainForm
 
     Public WithEvents cmdHDMOD1_ApplyTxCH60 As Button
     Public WithEvents cmdHDMOD1_ApplyTxCH45 As Button
-    Public WithEvents cmdTestSelectCH As ComboBox
+    Public WithEvents cmbTestSelectCH As ComboBox
     Public WithEvents cmdHDMOD1_ApplyATTLoop As Button
     Public WithEvents cmdCPUHexFile As Button
     Public WithEvents txtCPUHexFilePath As TextBox

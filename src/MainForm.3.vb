@@ -98,7 +98,7 @@ Partial Public Class MainForm
         End Try
 
         'set default values in SELECT CHANNEL Test menu
-        cmdTestSelectCH.SelectedIndex = 1
+        cmbTestSelectCH.SelectedIndex = 1
 
         txtNoteBoard.Text = "Please wait while loading device data..."
 

@@ -13,10 +13,6 @@ Imports System.Threading.Thread
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-#Region "General Attributes"
-
-#End Region
-
 #Region "General Methods"
 
     ''' <summary>
@@ -491,11 +487,11 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Returns True only when the end is reached. An early Exit Function returns the default False.
-    ''' Any runtime error, such as closing when UARTDriver is Nothing, jumps to L3 and also returns
-    ''' False.
+    ''' Any runtime error, such as closing when UARTDriver is Nothing, jumps to OpenFailed and also
+    ''' returns False.
     ''' </summary>
     Private Function OpenCommAdapterClass(En As Boolean) As Boolean
-        On Error GoTo L3
+        On Error GoTo OpenFailed
 
         Select Case strAdapterName
             Case "UART"
@@ -517,7 +513,7 @@ Partial Public Class MainForm
 
         Return True 'if we got this far we must be successful
 
-L3:
+OpenFailed:
         Return False
     End Function
     Private Sub lblMainAdapterStatus_DoubleClick(sender As Object, e As EventArgs) Handles lblMainAdapterStatus.DoubleClick
@@ -661,15 +657,15 @@ L3:
 
         If HDMOD.DeviceInfo.intSections > 1 Then
             intSelectedModulator = cmbSelectSection_User.SelectedIndex + 1
-            If Not HDMOD.GetPointedModulator(intPointedModulator) Then GoTo L0
+            If Not HDMOD.GetPointedModulator(intPointedModulator) Then GoTo SelectFailed
             If intSelectedModulator <> intPointedModulator Then
-                If Not HDMOD.PointMOD(intSelectedModulator) Then GoTo L0
+                If Not HDMOD.PointMOD(intSelectedModulator) Then GoTo SelectFailed
             End If
 
         End If
 
         Return True
-L0:
+SelectFailed:
         Return False
     End Function
 
@@ -677,7 +673,7 @@ L0:
     ''' The open and close buttons are kept mutually exclusive, so only one of them is enabled at a
     ''' time.
     ''' </summary>
-    Private Sub cmdMainOpenLogForm_Click_1(sender As Object, e As EventArgs) Handles cmdMainOpenLogForm.Click
+    Private Sub cmdMainOpenLogForm_Click(sender As Object, e As EventArgs) Handles cmdMainOpenLogForm.Click
         LogForm.Show()
         cmdMainOpenLogForm.Enabled = False
         cmdMainCloseLogForm.Enabled = True

@@ -106,7 +106,7 @@ Partial Public Class MainForm
         Dim intStartFrom As Integer
         Dim intStopAt As Integer
 
-        Select Case cmdTestSelectCH.SelectedIndex
+        Select Case cmbTestSelectCH.SelectedIndex
             Case = 0
                 intStartFrom = cmbSelectSection_User.SelectedIndex + 1
                 intStopAt = cmbSelectSection_User.SelectedIndex + 1
@@ -128,16 +128,16 @@ Partial Public Class MainForm
                 ' In all-sections mode each section gets the next channel up. With the CH21 preset
                 ' and 3 sections this gives 21, 22 and 23. In single-section mode the base channel
                 ' is used as is.
-                cmbHDMOD1TxChannel.Text = 8 + IIf(cmdTestSelectCH.SelectedIndex = 0, 0, intSectionIndex - 1)
+                cmbHDMOD1TxChannel.Text = 8 + IIf(cmbTestSelectCH.SelectedIndex = 0, 0, intSectionIndex - 1)
                 cmbHDMOD1Bandwidth.Text = "7MHz"
             ElseIf sender.Equals(cmdHDMOD1_ApplyTxCH21) Then
-                cmbHDMOD1TxChannel.Text = 21 + IIf(cmdTestSelectCH.SelectedIndex = 0, 0, intSectionIndex - 1)
+                cmbHDMOD1TxChannel.Text = 21 + IIf(cmbTestSelectCH.SelectedIndex = 0, 0, intSectionIndex - 1)
                 cmbHDMOD1Bandwidth.Text = "8MHz"
             ElseIf sender.Equals(cmdHDMOD1_ApplyTxCH45) Then
-                cmbHDMOD1TxChannel.Text = 45 + IIf(cmdTestSelectCH.SelectedIndex = 0, 0, intSectionIndex - 1)
+                cmbHDMOD1TxChannel.Text = 45 + IIf(cmbTestSelectCH.SelectedIndex = 0, 0, intSectionIndex - 1)
                 cmbHDMOD1Bandwidth.Text = "8MHz"
             ElseIf sender.Equals(cmdHDMOD1_ApplyTxCH60) Then
-                cmbHDMOD1TxChannel.Text = 60 + IIf(cmdTestSelectCH.SelectedIndex = 0, 0, intSectionIndex - 1)
+                cmbHDMOD1TxChannel.Text = 60 + IIf(cmbTestSelectCH.SelectedIndex = 0, 0, intSectionIndex - 1)
                 cmbHDMOD1Bandwidth.Text = "8MHz"
             End If
             ' The preset button is passed on as the sender. ApplyTx therefore skips its readback
@@ -145,7 +145,7 @@ Partial Public Class MainForm
             Call cmdHDMOD1_ApplyTx_Click(sender, e)
         Next
 
-        Select Case cmdTestSelectCH.SelectedIndex
+        Select Case cmbTestSelectCH.SelectedIndex
             Case = 0
 
             Case = 1

@@ -141,7 +141,7 @@ Partial Class MainForm
         Me.tabProg.Controls.Add(Me.cmdCPUHexFile)
         Me.tabProg.Controls.Add(Me.txtCPUHexFilePath)
         Me.tabProg.Controls.Add(Me.cmdHDMOD1_ApplyATTLoop)
-        Me.tabProg.Controls.Add(Me.cmdTestSelectCH)
+        Me.tabProg.Controls.Add(Me.cmbTestSelectCH)
         Me.tabProg.Controls.Add(Me.cmdHDMOD1_ApplyTxCH60)
         Me.tabProg.Controls.Add(Me.cmdHDMOD1_ApplyTxCH45)
         Me.tabProg.Controls.Add(Me.cmdHDMOD1_ApplyTxCH8)
@@ -260,18 +260,18 @@ Partial Class MainForm
         Me.cmdHDMOD1_ApplyATTLoop.UseVisualStyleBackColor = False
 
 
-        Me.cmdTestSelectCH.BackColor = System.Drawing.SystemColors.Window
-        Me.cmdTestSelectCH.Cursor = System.Windows.Forms.Cursors.Default
-        Me.cmdTestSelectCH.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmdTestSelectCH.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.cmdTestSelectCH.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cmdTestSelectCH.Items.AddRange(New Object() {"For the Current Modulator", "For All Modulators"})
-        Me.cmdTestSelectCH.Location = New System.Drawing.Point(870, 55)
-        Me.cmdTestSelectCH.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.cmdTestSelectCH.Name = "cmdTestSelectCH"
-        Me.cmdTestSelectCH.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.cmdTestSelectCH.Size = New System.Drawing.Size(271, 29)
-        Me.cmdTestSelectCH.TabIndex = 550
+        Me.cmbTestSelectCH.BackColor = System.Drawing.SystemColors.Window
+        Me.cmbTestSelectCH.Cursor = System.Windows.Forms.Cursors.Default
+        Me.cmbTestSelectCH.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbTestSelectCH.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.cmbTestSelectCH.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.cmbTestSelectCH.Items.AddRange(New Object() {"For the Current Modulator", "For All Modulators"})
+        Me.cmbTestSelectCH.Location = New System.Drawing.Point(870, 55)
+        Me.cmbTestSelectCH.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
+        Me.cmbTestSelectCH.Name = "cmbTestSelectCH"
+        Me.cmbTestSelectCH.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.cmbTestSelectCH.Size = New System.Drawing.Size(271, 29)
+        Me.cmbTestSelectCH.TabIndex = 550
 
 
         Me.cmdHDMOD1_ApplyTxCH60.BackColor = System.Drawing.Color.Khaki

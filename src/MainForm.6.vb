@@ -6,15 +6,8 @@ Imports System.Threading.Thread
 Partial Public Class MainForm
     Inherits Form
 
-#Region "1. Definitions"
-
-    'For the modulator device (HDMOD)...
-
-    'Here, variables related to the MSG() method...
-#End Region
-
-#Region "13. HDMOD POST"
-#Region "13.1 IR Power"
+#Region "HDMOD POST"
+#Region "IR Power"
     Private Sub cmdHDMOD1_GetIRPower_Click(sender As Object, e As EventArgs) Handles cmdHDMOD1_GetIRPower.Click
         MSG(strWait, "Reading IR Power Settings", Color.Coral, True)
         ' On failure this sets booGlobalError, which GetAll and channel selection read to stop
@@ -64,7 +57,7 @@ ApplyIRPowerFailed:
     End Sub
 #End Region
 
-#Region "13.2 GetAll"
+#Region "GetAll"
     Private Sub cmdHDMOD1_GetAll_Click(sender As Object, e As EventArgs) Handles cmdHDMOD1_GetAll.Click
         If Not CheckAdapter() Then Exit Sub
         ' Each sub-read sets booGlobalError on failure, and the guarded reads after it are then
@@ -148,17 +141,17 @@ SelectSectionFailed:
     End Sub
 #End Region
 
-#Region "13.3 Reset"
+#Region "Reset"
     Private Sub cmdHDMOD1_Reset_Click(sender As Object, e As EventArgs) Handles cmdHDMOD1_Reset.Click
         If Not CheckAdapter() Then Exit Sub
         MSG(strWait, "Applying Tx Settings", Color.Coral, True)
 
-        If Not HDMOD.ApplyReset() Then GoTo ApplyAndTuneTxFailed
+        If Not HDMOD.ApplyReset() Then GoTo ResetFailed
 
         MSG(strDone, , Color.YellowGreen, True)
         Exit Sub
 
-ApplyAndTuneTxFailed:
+ResetFailed:
         MSG(strFailed, , Color.Coral, False)
     End Sub
 
@@ -218,7 +211,7 @@ FactorySettingsFailed:
         MSG(strFailed, , Color.Coral, False)
     End Sub
 
-    Private Sub cmdHDMOD1_FWUpdate_Click(sender As Object, e As EventArgs) Handles cmdHDMOD1_SWUpdate.Click
+    Private Sub cmdHDMOD1_SWUpdate_Click(sender As Object, e As EventArgs) Handles cmdHDMOD1_SWUpdate.Click
         Dim intDialogResult As Integer
         Dim intProcessID As Integer = 0
 
@@ -272,7 +265,7 @@ Restore the desirable operating settings."
     End Sub
 #End Region
 
-#Region "13.4 MOD"
+#Region "MOD"
     Private Sub cmdHDMOD1MODRegRead_Click(sender As Object, e As EventArgs) Handles cmdHDMOD1MODRegRead1Byte.Click, cmdHDMOD1MODRegRead2Byte.Click
         Dim intNoOfBytestoRead As Integer
         Dim strRegisterVal As String = ""
@@ -389,8 +382,5 @@ ReadCxFailed:
         MSG(strFailed, , Color.Coral, False)
     End Sub
 #End Region
-#End Region
-
-#Region "Designer Components"
 #End Region
 End Class

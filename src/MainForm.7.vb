@@ -1,5 +1,4 @@
 Imports System.IO
-Imports ModConfig.HDMOD
 Partial Public Class MainForm
     Inherits Form
 
@@ -67,7 +66,6 @@ Partial Public Class MainForm
                 Exit Sub
         End Select
 
-Cmd_Switch:
         Select Case cmdDC_Button.Name
 
             Case "cmdHDMOD1_DC_I_Down",
@@ -100,7 +98,6 @@ Cmd_Switch:
             strRegValue = FormatRegister(Hex(2 * intFullScale + intVal), "Hex", 2)
         End If
 
-next_switch:
         Select Case cmdDC_Button.Name
 
             Case "cmdHDMOD1_DC_I_Up",

@@ -29,7 +29,7 @@ Partial Public Class MainForm
         Else
             ' Reached only for an unknown sender. Falls through to the red indicator.
             AppErrMSG("Internal Error")
-            GoTo L0
+            GoTo ResetHostFailed
         End If
         indResetHost.BackColor = Color.Orange
 
@@ -39,7 +39,7 @@ Partial Public Class MainForm
             Exit Sub
         End If
 
-L0:
+ResetHostFailed:
         indResetHost.BackColor = Color.Red
         MSG(strFailed, "", Color.Coral, False)
 
@@ -66,25 +66,25 @@ L0:
         IndProg.BackColor = Color.Orange
 
         ' Release code 0, as in cmdResetHost_Click, is sent before the script runs.
-        If HDMOD.ResetHost(0) = False Then GoTo L0
+        If HDMOD.ResetHost(0) = False Then GoTo ProgHostFailed
         shellOut = Shell(ProgRoutine, AppWinStyle.NormalFocus, True, 10000)
         ' Shell returns 0 once the script has ended, and its process ID when the wait ran out.
-        If shellOut <> 0 Then GoTo L0
+        If shellOut <> 0 Then GoTo ProgHostFailed
 
         ' All done
         IndProg.BackColor = Color.Green
         MSG(strDone, "", Color.YellowGreen, True)
         Exit Sub
 
-L0:
+ProgHostFailed:
         MSG(strFailed, "Process Terminated due to an Internal Error.", Color.Coral, False)
 
     End Sub
 
     ''' <summary>
     ''' Programs EDID and encoder for each checked section, then reads encoder activity, then
-    ''' optionally the host firmware. L0 ends on communication failures or unexpected values, L1
-    ''' when a section fails to program.
+    ''' optionally the host firmware. InternalError ends on communication failures or unexpected
+    ''' values, TargetBoardImpairment when a section fails to program.
     ''' </summary>
     Private Sub cmdProgAll_Click(sender As Object, e As EventArgs) Handles cmdProgAll.Click
 
@@ -95,7 +95,7 @@ L0:
         Dim CurrentProgENCActivity As Label
         Dim CurrentProgEDID As Label
         Dim CurrentProgEnSection As CheckBox
-        Dim IndProag As Label
+        Dim IndProg As Label
         Dim ShellOutHost As Integer = 0
 
         If Not CheckAdapter() Then Exit Sub
@@ -105,8 +105,8 @@ L0:
         ResetAllProgIndicators()
 
         ' Each stage starts from PointMOD(0) and then points at each section in turn.
-        If Not HDMOD.PointMOD(0) Then GoTo L0
-        If Not HDMOD.ResetENC(1) Then GoTo L0
+        If Not HDMOD.PointMOD(0) Then GoTo InternalError
+        If Not HDMOD.ResetENC(1) Then GoTo InternalError
 
 
         ' programming the EDIDs and the Encoders
@@ -118,13 +118,13 @@ L0:
             CurrentProgEDID = TabCtrl.TabPages("tabProg").Controls("indProgEDID" & intCurrentSection)
             CurrentProgENC = TabCtrl.TabPages("tabProg").Controls("indProgENC" & intCurrentSection)
             If CurrentProgEnSection.CheckState = CheckState.Checked Then
-                If Not HDMOD.PointMOD(intCurrentSection) Then GoTo L0
+                If Not HDMOD.PointMOD(intCurrentSection) Then GoTo InternalError
                 If cbxProgEN_EDID.CheckState = CheckState.Checked Then
                     MSG(strWait, "Programming EDID " & intCurrentSection, Color.Coral, True)
                     CurrentProgEDID.BackColor = Color.Orange
                     If Not HDMOD.ProgEDID Then
                         CurrentProgEDID.BackColor = Color.Red
-                        GoTo L1
+                        GoTo TargetBoardImpairment
                     End If
                     CurrentProgEDID.BackColor = Color.Green
                 End If
@@ -133,14 +133,14 @@ L0:
                     CurrentProgENC.BackColor = Color.Orange
                     If Not HDMOD.ProgENC Then
                         CurrentProgENC.BackColor = Color.Red
-                        GoTo L1
+                        GoTo TargetBoardImpairment
                     End If
                     CurrentProgENC.BackColor = Color.Green
                 End If
             End If
         Next
 
-        If Not HDMOD.PointMOD(0) Then GoTo L0
+        If Not HDMOD.PointMOD(0) Then GoTo InternalError
         ' Activity is read only when its box is ticked, and only for the sections checked above.
         If cbxProgEN_Activity.CheckState = CheckState.Checked Then
             ' reading ENC Activity
@@ -148,12 +148,12 @@ L0:
                 CurrentProgEnSection = TabCtrl.TabPages("tabProg").Controls("cbxProgEN_MOD" & intCurrentSection)
                 CurrentProgENCActivity = TabCtrl.TabPages("tabProg").Controls("indProgENCActivity" & intCurrentSection)
                 If CurrentProgEnSection.CheckState = CheckState.Checked Then
-                    If Not HDMOD.PointMOD(intCurrentSection) Then GoTo L0
+                    If Not HDMOD.PointMOD(intCurrentSection) Then GoTo InternalError
                     MSG(strWait, "Reading Encoder " & intCurrentSection & " Activity", Color.Coral, True)
                     CurrentProgENCActivity.BackColor = Color.Orange
-                    If Not HDMOD.GetENCActivity(ENCActivity) Then GoTo L0
+                    If Not HDMOD.GetENCActivity(ENCActivity) Then GoTo InternalError
                     ' 0 shows green and 1 shows red. A red result does not stop the loop. Any
-                    ' other value aborts through L0.
+                    ' other value aborts through InternalError.
                     Select Case ENCActivity
                         Case 0
                             CurrentProgENCActivity.BackColor = Color.Green
@@ -161,32 +161,32 @@ L0:
                             CurrentProgENCActivity.BackColor = Color.Red
                         Case Else
                             AppErrMSG("Unknown ENC Activity: " & ENCActivity & " Returned")
-                            GoTo L0
+                            GoTo InternalError
                     End Select
                 End If
             Next
         End If
 
-        IndProag = TabCtrl.TabPages("tabProg").Controls("indProgHostFW")
+        IndProg = TabCtrl.TabPages("tabProg").Controls("indProgHostFW")
         If cbxProgHostFW.CheckState = CheckState.Checked Then
-            IndProag.BackColor = Color.Orange
+            IndProg.BackColor = Color.Orange
             ' Programming Bridge PIC
-            If HDMOD.ResetHost(0) = False Then GoTo L0
+            If HDMOD.ResetHost(0) = False Then GoTo InternalError
             ProgRoutine = "PIC Program.cmd"
             ' Shell waits up to 10 000 ms for the script to exit before returning.
             ShellOutHost = Shell(ProgRoutine, AppWinStyle.NormalFocus, True, 10000)
-            If ShellOutHost <> 0 Then GoTo L0
-            IndProag.BackColor = Color.Green
+            If ShellOutHost <> 0 Then GoTo InternalError
+            IndProg.BackColor = Color.Green
         End If
 
         MSG(strDone, "", Color.YellowGreen, True)
         Exit Sub
 
-L0:
+InternalError:
         MSG(strFailed, "Process Terminated due to an Internal Error.", Color.Coral, False)
         Exit Sub
 
-L1:
+TargetBoardImpairment:
         MSG(strFailed, "Process Terminated due to a Target Board  Impairment.", Color.Coral, False)
 
     End Sub
@@ -290,15 +290,15 @@ L1:
         Dim LenVendor As Integer = 15
         Dim strVendorFromGUI As String = txtDevInfVendor.Text
         Dim strVendorASCII As String = ChangeStringToASCII(strVendorFromGUI, -1)
-        Dim intLenVendorActulaChars As Integer = Len(strVendorASCII) / 2
+        Dim intLenVendorActualChars As Integer = Len(strVendorASCII) / 2
 
-        If intLenVendorActulaChars >= LenVendor Then  ' trim...
+        If intLenVendorActualChars >= LenVendor Then  ' trim...
             strVendorASCII = Strings.Left(strVendorASCII, 2 * LenVendor)
         Else  ' pad
             ' Two hex characters per input character, as the halving above assumes. A 3-character
             ' vendor gets 12 pad pairs to reach 30 characters, and the "00" terminator below
             ' brings the field to 32.
-            Dim intnoOfPadZeros As Integer = LenVendor - intLenVendorActulaChars
+            Dim intnoOfPadZeros As Integer = LenVendor - intLenVendorActualChars
             For intnextNo As Integer = 1 To intnoOfPadZeros
                 strVendorASCII += "00"
             Next
@@ -309,12 +309,12 @@ L1:
         Dim LenModel As Integer = 15
         Dim strModelFromGUI As String = txtDevInfModel.Text
         Dim strModelASCII As String = ChangeStringToASCII(strModelFromGUI, -1)
-        Dim intLenModelActulaChars As Integer = Len(strModelASCII) / 2
+        Dim intLenModelActualChars As Integer = Len(strModelASCII) / 2
 
-        If intLenModelActulaChars >= LenModel Then  ' trim...
+        If intLenModelActualChars >= LenModel Then  ' trim...
             strModelASCII = Strings.Left(strModelASCII, 2 * LenModel)
         Else  ' pad
-            Dim intnoOfPadZeros As Integer = LenModel - intLenModelActulaChars
+            Dim intnoOfPadZeros As Integer = LenModel - intLenModelActualChars
             For intnextNo As Integer = 1 To intnoOfPadZeros
                 strModelASCII += "00"
             Next
@@ -339,12 +339,12 @@ L1:
         Dim LenDescription As Integer = 31
         Dim strDescriptionFromGUI As String = txtDevInfDescription.Text
         Dim strDescriptionASCII As String = ChangeStringToASCII(strDescriptionFromGUI, -1)
-        Dim intLenDescriptionActulaChars As Integer = Len(strDescriptionASCII) / 2
+        Dim intLenDescriptionActualChars As Integer = Len(strDescriptionASCII) / 2
 
-        If intLenDescriptionActulaChars >= LenDescription Then  ' trim...
+        If intLenDescriptionActualChars >= LenDescription Then  ' trim...
             strDescriptionASCII = Strings.Left(strDescriptionASCII, 2 * LenDescription)
         Else  ' pad
-            Dim intnoOfPadZeros As Integer = LenDescription - intLenDescriptionActulaChars
+            Dim intnoOfPadZeros As Integer = LenDescription - intLenDescriptionActualChars
             For intnextNo As Integer = 1 To intnoOfPadZeros
                 strDescriptionASCII += "00"
             Next
@@ -478,62 +478,62 @@ L1:
 
             ' 1. Splitter...
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 1 + 8, 1)
-            ' A failure jumps to L0 with the fields above already written to DeviceInfo, and the
-            ' GUI is not adapted.
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "01") Then GoTo L0
+            ' A failure jumps to DecomposeFailed with the fields above already written to DeviceInfo,
+            ' and the GUI is not adapted.
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "01") Then GoTo DecomposeFailed
 
             ' 2. EEPROM...
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 2 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "02") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "02") Then GoTo DecomposeFailed
 
             ' 3. Analog inputs...
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 3 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "03") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "03") Then GoTo DecomposeFailed
 
             ' 4. modulators...
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 4 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "04") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "04") Then GoTo DecomposeFailed
 
             ' 5. RF Attenuators...
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 5 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "05") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "05") Then GoTo DecomposeFailed
 
             ' 6. RF Loop Though...
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 6 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "06") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "06") Then GoTo DecomposeFailed
 
             ' 7. IR Transmitters...
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 7 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "07") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "07") Then GoTo DecomposeFailed
 
             ' 8 IR Power...
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 8 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "08") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "08") Then GoTo DecomposeFailed
 
             ' 9. - 16. remaining HW configuration nibbles...
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 9 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "09") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "09") Then GoTo DecomposeFailed
 
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 10 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "10") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "10") Then GoTo DecomposeFailed
 
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 11 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "11") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "11") Then GoTo DecomposeFailed
 
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 12 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "12") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "12") Then GoTo DecomposeFailed
 
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 13 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "13") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "13") Then GoTo DecomposeFailed
 
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 14 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "14") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "14") Then GoTo DecomposeFailed
 
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 15 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "15") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "15") Then GoTo DecomposeFailed
 
             strHWConfigurationNibble = Mid(.strDeviceInfoString, 4 * 2 * 0 + 16 + 8, 1)
-            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "16") Then GoTo L0
+            If Not AnalyzeHWConfigurationNibble(strHWConfigurationNibble, "16") Then GoTo DecomposeFailed
 
             ' all required HW flags extracted.
 
@@ -568,7 +568,7 @@ L1:
 
         Exit Sub
 
-L0:
+DecomposeFailed:
 
         AppErrMSG("Error while decomposing Device Info")
 
@@ -642,7 +642,7 @@ L0:
 
     End Sub
 
-    Private Sub SetHDMISpritterFlags(ByVal intVersion As Integer, ByVal intEnabled As Integer, ByVal intPresent As Integer)
+    Private Sub SetHDMISplitterFlags(ByVal intVersion As Integer, ByVal intEnabled As Integer, ByVal intPresent As Integer)
 
         ' setting FW version...
         cmbDevInfV01.SelectedIndex = 0

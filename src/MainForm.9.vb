@@ -18,7 +18,7 @@ Partial Public Class MainForm
                     ' step. The last argument is the channel count: 1 for single models, 4 for
                     ' quad models.
                     SetDeviceIdentity("MIRONO", "00", "HDMOD-6F", "HD DVB-T Modulator", 1)
-                    SetHDMISpritterFlags(0, 1, 1)
+                    SetHDMISplitterFlags(0, 1, 1)
                     SetEEPROMFlags(0, 1, 1)
                     SetAnalogInputFlags(0, 1, 1)
                     SetModulatorFlags(0, 1, 1)
@@ -28,7 +28,7 @@ Partial Public Class MainForm
                     SetIRPowerFlags(0, 1, 1)
                 Case "MIRONO HDMOD-6S"
                     SetDeviceIdentity("MIRONO", "00", "HDMOD-6S", "HD DVB-T Modulator", 1)
-                    SetHDMISpritterFlags(0, 1, 1)
+                    SetHDMISplitterFlags(0, 1, 1)
                     SetEEPROMFlags(0, 1, 1)
                     SetAnalogInputFlags(0, 0, 0)
                     SetModulatorFlags(0, 1, 1)
@@ -38,7 +38,7 @@ Partial Public Class MainForm
                     SetIRPowerFlags(0, 1, 1)
                 Case "MIRONO HDMOD-6L"
                     SetDeviceIdentity("MIRONO", "00", "HDMOD-6L", "HD DVB-T Modulator", 1)
-                    SetHDMISpritterFlags(0, 1, 1)
+                    SetHDMISplitterFlags(0, 1, 1)
                     SetEEPROMFlags(0, 1, 1)
                     SetAnalogInputFlags(0, 0, 0)
                     SetModulatorFlags(0, 1, 1)
@@ -48,7 +48,7 @@ Partial Public Class MainForm
                     SetIRPowerFlags(0, 0, 0)
                 Case "MIRONO HDMOD-Q1"
                     SetDeviceIdentity("MIRONO", "00", "HDMOD-Q1", "Quad HD DVB-T Modulator", 4)
-                    SetHDMISpritterFlags(0, 0, 0)
+                    SetHDMISplitterFlags(0, 0, 0)
                     SetEEPROMFlags(0, 1, 1)
                     SetAnalogInputFlags(0, 0, 0)
                     SetModulatorFlags(0, 1, 1)
@@ -59,7 +59,7 @@ Partial Public Class MainForm
 
                 Case "PELROMEX 287544"
                     SetDeviceIdentity("PELROMEX", "03", "287544", "HMODTV-LT", 1)
-                    SetHDMISpritterFlags(0, 1, 1)
+                    SetHDMISplitterFlags(0, 1, 1)
                     SetEEPROMFlags(0, 1, 1)
                     SetAnalogInputFlags(0, 1, 1)
                     SetModulatorFlags(0, 1, 1)
@@ -69,7 +69,7 @@ Partial Public Class MainForm
                     SetIRPowerFlags(0, 0, 0)
                 Case "PELROMEX 287546"
                     SetDeviceIdentity("PELROMEX", "03", "287546", "HMODTV-LT MINI", 1)
-                    SetHDMISpritterFlags(0, 1, 1)
+                    SetHDMISplitterFlags(0, 1, 1)
                     SetEEPROMFlags(0, 1, 1)
                     SetAnalogInputFlags(0, 0, 0)
                     SetModulatorFlags(0, 1, 1)
@@ -80,7 +80,7 @@ Partial Public Class MainForm
 
                 Case "HDMOD-Q1 Tester"
                 SetDeviceIdentity("MIRONO", "00", "Q1 Tester", "HDMOD-Q1 Tester", 4)
-                SetHDMISpritterFlags(0, 0, 0)
+                SetHDMISplitterFlags(0, 0, 0)
                 SetEEPROMFlags(0, 0, 0)
                 SetAnalogInputFlags(0, 0, 0)
                 SetModulatorFlags(0, 0, 0)
@@ -91,7 +91,7 @@ Partial Public Class MainForm
 
                 Case "SPACE MOD-HDMI L"
                 SetDeviceIdentity("SPACE TV", "08", "MOD-HDMI L", "Full HD DVB-T modulator", 1)
-                SetHDMISpritterFlags(0, 1, 1)
+                SetHDMISplitterFlags(0, 1, 1)
                 SetEEPROMFlags(0, 1, 1)
                 SetAnalogInputFlags(0, 1, 1)
                 SetModulatorFlags(0, 1, 1)
@@ -101,7 +101,7 @@ Partial Public Class MainForm
                 SetIRPowerFlags(0, 0, 0)
             Case "SPACE MOD-HDMI Q"
                 SetDeviceIdentity("SPACE TV", "08", "MOD-HDMI Q", "Quad Full HD DVB-T modulator", 4)
-                SetHDMISpritterFlags(0, 0, 0)
+                SetHDMISplitterFlags(0, 0, 0)
                 SetEEPROMFlags(0, 1, 1)
                 SetAnalogInputFlags(0, 0, 0)
                 SetModulatorFlags(0, 1, 1)

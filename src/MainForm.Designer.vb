@@ -309,7 +309,7 @@ Partial Public Class MainForm
     Me.cmdCPUHexFile = New System.Windows.Forms.Button
     Me.txtCPUHexFilePath = New System.Windows.Forms.TextBox
     Me.cmdHDMOD1_ApplyATTLoop = New System.Windows.Forms.Button
-    Me.cmdTestSelectCH = New System.Windows.Forms.ComboBox
+    Me.cmbTestSelectCH = New System.Windows.Forms.ComboBox
     Me.cmdHDMOD1_ApplyTxCH60 = New System.Windows.Forms.Button
     Me.cmdHDMOD1_ApplyTxCH45 = New System.Windows.Forms.Button
     Me.cmdHDMOD1_ApplyTxCH8 = New System.Windows.Forms.Button
