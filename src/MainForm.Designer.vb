@@ -931,12 +931,12 @@ Partial Public Class MainForm
     Me.lblONETIDComments.Cursor = System.Windows.Forms.Cursors.Default
     Me.lblONETIDComments.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
     Me.lblONETIDComments.ForeColor = System.Drawing.SystemColors.ControlText
-    InitializeComponentPart2()
-    InitializeComponentPart3()
-    InitializeComponentPart4()
-    InitializeComponentPart5()
-    InitializeComponentPart6()
-    InitializeComponentPart7()
+    InitializeMultiplexerEncoderLayout()
+    InitializeDvbtAboutLayout()
+    InitializeDeviceInfoAuxLayout()
+    InitializeTablesCalibrationLayout()
+    InitializeProgTabLayout()
+    InitializeMainWindowLayout()
   End Sub
 
 End Class

@@ -5,7 +5,7 @@ Partial Class MainForm
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeDvbtAboutLayout()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me.cmbHDMOD1MODGain.Size = New System.Drawing.Size(46, 29)
         Me.cmbHDMOD1MODGain.TabIndex = 341

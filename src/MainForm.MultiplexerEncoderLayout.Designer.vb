@@ -2,7 +2,7 @@ Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeMultiplexerEncoderLayout()
         Me.lblONETIDComments.Location = New System.Drawing.Point(268, 240)
         Me.lblONETIDComments.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.lblONETIDComments.Name = "lblONETIDComments"

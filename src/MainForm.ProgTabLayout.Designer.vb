@@ -2,7 +2,7 @@ Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeProgTabLayout()
         Me.cmdHDMOD1_C1_Get.Name = "cmdHDMOD1_C1_Get"
         Me.cmdHDMOD1_C1_Get.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.cmdHDMOD1_C1_Get.Size = New System.Drawing.Size(120, 37)

@@ -5,7 +5,7 @@ Partial Class MainForm
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeTablesCalibrationLayout()
         Me.cbxTableToENC2.UseVisualStyleBackColor = True
         '
         'cbxTableToENC1
