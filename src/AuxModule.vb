@@ -115,7 +115,7 @@ Module AuxModule
     End Function
     Public Function CheckNumericString(ByVal strData As String, ByRef strModeN As String, ByRef MsgEN As Boolean) As Boolean
         Dim NumStr As String
-        Dim intIntegerLenght As Short
+        Dim intCharPosition As Short
         Dim tmpIA As String
         Dim StringLen As Long
 
@@ -141,21 +141,21 @@ Module AuxModule
         StringLen = Len(strData)
         ' Empty input is rejected.
         If StringLen = 0 Then Exit Function
-        For intIntegerLenght = 1 To StringLen
-            tmpIA = Mid(strData, intIntegerLenght, 1)
+        For intCharPosition = 1 To StringLen
+            tmpIA = Mid(strData, intCharPosition, 1)
             ' In the exact modes "Int" and "Dec", a sign ("+" or "-") is only accepted in the
             ' first position.
-            If InStr(1, NumStr, tmpIA) = 0 Or ((strModeN = "Int" Or strModeN = "Dec") And (InStr(1, "+-", tmpIA) > 0 And intIntegerLenght > 1)) Then
+            If InStr(1, NumStr, tmpIA) = 0 Or ((strModeN = "Int" Or strModeN = "Dec") And (InStr(1, "+-", tmpIA) > 0 And intCharPosition > 1)) Then
                 CheckNumericString = False
                 If MsgEN Then UserErrMSG("Invalid Entry")
                 Exit Function
             End If
-        Next intIntegerLenght
+        Next intCharPosition
         CheckNumericString = True
     End Function
     Public Function CheckNumericControl(ByRef NC As TextBox, ByRef strModeN As String, ByRef MsgEN As Boolean) As Boolean
         Dim NumStr As String
-        Dim intIntegerLenght As Short
+        Dim intCharPosition As Short
         Dim tmpIA As String
         Dim StrLen As Long
         Dim CC As Short
@@ -194,14 +194,14 @@ Module AuxModule
         End Select
 
         StrLen = Len(NC.Text)
-        For intIntegerLenght = 1 To StrLen
-            tmpIA = Mid(NC.Text, intIntegerLenght, 1)
-            If InStr(1, NumStr, tmpIA) = 0 Or ((strModeN = "Int" Or strModeN = "Dec") And (InStr(1, NumStr, tmpIA) = 1 And intIntegerLenght > 1)) Then
+        For intCharPosition = 1 To StrLen
+            tmpIA = Mid(NC.Text, intCharPosition, 1)
+            If InStr(1, NumStr, tmpIA) = 0 Or ((strModeN = "Int" Or strModeN = "Dec") And (InStr(1, NumStr, tmpIA) = 1 And intCharPosition > 1)) Then
                 CheckNumericControl = False
                 If MsgEN Then UserErrMSG("Invalid Entry")
                 Exit Function
             End If
-        Next intIntegerLenght
+        Next intCharPosition
         ' Going through Double normalises the text, so "007" becomes "7".
         If strModeN = "Dec" Then NC.Text = CDbl(NC.Text)
         CheckNumericControl = True

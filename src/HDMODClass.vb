@@ -184,7 +184,7 @@ L_ErrHandler:
     Function SetAdapter() As Boolean
         On Error GoTo L_ErrHandler    'Setting the UART to 57600
         SetAdapter = UARTDriver.EnableUART(False) And
-                     UARTDriver.SetUART(strComPortName, intBaudRate, 8, StopBits.One, Parity.None) And
+                     UARTDriver.SetUART(strComPortName, intBaudRate, 8, intStopBits, Parity.None) And
                      UARTDriver.EnableUART(True)
 L_ErrHandler:
         Exit Function
@@ -427,7 +427,7 @@ L_ErrHandler:
         If Not CheckResponse(42, strResponse, True) Then Exit Function
         'Return Values
         Dim ENCFwNumber As String
-        Dim intVendorID As String
+        Dim intVendorID As Integer
         Dim ENCFWVersion As String
         ' Byte 5 holds two version digits, one per hex nibble. Byte 6 is parsed as decimal digits,
         ' not hex. Example: bytes "2312" give FWVer1 "2.3.12".
@@ -866,7 +866,7 @@ L_ErrHandler:
 
         ' New settings are followed by reboot mode 1. True comes back only when both the write and
         ' the reboot are acknowledged. The media and Tx apply routines end the same way.
-        If Not (ApplyReboot(1)) Then Exit Function
+        If Not (ApplyReboot(REBOOT.UPDATE)) Then Exit Function
         'Return TRUE
         ApplyTSSettings = True
     End Function
@@ -1197,7 +1197,7 @@ L_ErrHandler:
         'VERIFY RESPONSE LENGTH AND STATUS CODE>
         If Not CheckResponse(1, strResponse, True) Then Exit Function
 
-        If Not (ApplyReboot(1)) Then Exit Function
+        If Not (ApplyReboot(REBOOT.UPDATE)) Then Exit Function
         Return True
     End Function
 
@@ -1365,7 +1365,7 @@ L_ErrHandler:
         'VERIFY RESPONSE LENGTH AND STATUS CODE>
         If Not CheckResponse(1, strResponse, True) Then Exit Function
 
-        If Not (ApplyReboot(1)) Then Exit Function
+        If Not (ApplyReboot(REBOOT.UPDATE)) Then Exit Function
         'Return TRUE
         ApplyTxSettings = True
     End Function

@@ -328,7 +328,7 @@ ModTestFailed:
     Private Sub cmdHDMOD1_DC_I_Get_Click(sender As Object, e As EventArgs) Handles cmdHDMOD1_DC_I_Get.Click, cmdHDMOD1_DC_Q_Get.Click, cmdHDMOD1_C2_Get.Click, cmdHDMOD1_C1_Get.Click, cmdHDMOD1_C3_Get.Click
         Dim strRegister, strRegisterVal As String
         Dim cmbtn As Button
-        Dim intHighLim, intDC_I As Integer
+        Dim intHighLim, intRegValue As Integer
 
         strRegisterVal = ""
         If Not CheckAdapter() Then Exit Sub
@@ -357,23 +357,23 @@ ModTestFailed:
         If Not HDMOD.ReadModRegister(cmbHDMOD1MODRegGroup.Text, strRegister, 2, strRegisterVal) Then GoTo ReadCxFailed
         ' The register value comes back as hexadecimal text, so "&H" is prefixed before converting
         ' it to a number.
-        intDC_I = CInt("&H" & strRegisterVal)
+        intRegValue = CInt("&H" & strRegisterVal)
         ' Values at or above intHighLim are negative in two's complement over twice intHighLim.
         ' With &H100 the range is -256 to 255, so &H1FF (511) becomes 511 - 512 = -1. With &H400
         ' the range is -1024 to 1023, so &H7FF (2047) becomes -1.
-        If intDC_I >= intHighLim Then intDC_I = intDC_I - 2 * intHighLim
+        If intRegValue >= intHighLim Then intRegValue = intRegValue - 2 * intHighLim
 
         Select Case cmbtn.Name
             Case "cmdHDMOD1_DC_I_Get"
-                txtHDMOD1_DC_I.Text = intDC_I
+                txtHDMOD1_DC_I.Text = intRegValue
             Case "cmdHDMOD1_DC_Q_Get"
-                txtHDMOD1_DC_Q.Text = intDC_I
+                txtHDMOD1_DC_Q.Text = intRegValue
             Case "cmdHDMOD1_C1_Get"
-                txtHDMOD1_C1.Text = intDC_I
+                txtHDMOD1_C1.Text = intRegValue
             Case "cmdHDMOD1_C2_Get"
-                txtHDMOD1_C2.Text = intDC_I
+                txtHDMOD1_C2.Text = intRegValue
             Case "cmdHDMOD1_C3_Get"
-                txtHDMOD1_C3.Text = intDC_I
+                txtHDMOD1_C3.Text = intRegValue
         End Select
         MSG(strDone, , Color.YellowGreen, True)
         Exit Sub

@@ -108,7 +108,6 @@ xError:
         Dim BytArr(1000) As Byte
 
         Dim lngLenLoop As Long, ii As Long
-        Dim Arrbyte As Byte
 
         On Error GoTo xError
 
